@@ -729,7 +729,7 @@ Partial Class C_frmCampe
         'C_frmCampe
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1245, 863)
         Me.Controls.Add(Me.btnHelp)
         Me.Controls.Add(Me.Label2)

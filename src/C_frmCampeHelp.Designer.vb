@@ -37,7 +37,7 @@ Partial Class C_frmCampeHelp
         'C_frmCampeHelp
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(656, 704)
         Me.Controls.Add(Me.lblHelp)
         Me.Name = "C_frmCampeHelp"

@@ -67,7 +67,7 @@ Partial Class C_frmConf
         'C_frmConf
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 863)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.lblFontSize)

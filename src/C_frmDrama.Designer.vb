@@ -2401,7 +2401,7 @@ Partial Class C_frmDrama
         'C_frmDrama
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 863)
         Me.Controls.Add(Me.PanelGoOther)
         Me.Controls.Add(Me.chkGoOther)

@@ -742,7 +742,7 @@ Partial Class C_frmItemC
         'C_frmItemC
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 863)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label3)

@@ -1117,7 +1117,7 @@ Partial Class C_frmItemE
         'C_frmItemE
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 863)
         Me.Controls.Add(Me.Label22)
         Me.Controls.Add(Me.Label5)

@@ -46,7 +46,7 @@ Partial Class C_frmMasterList
         'C_frmMasterList
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(286, 568)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.lv_List)

@@ -351,7 +351,7 @@ Partial Class C_frmMenu
         'C_frmMenu
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 863)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)

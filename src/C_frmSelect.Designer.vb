@@ -727,7 +727,7 @@ Partial Class C_frmSelect
         'C_frmSelect
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 863)
         Me.Controls.Add(Me.lblUpdLine)
         Me.Controls.Add(Me.lblDelLine)

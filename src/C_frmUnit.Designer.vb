@@ -1190,7 +1190,7 @@ Partial Class C_frmUnit
         'C_frmUnit
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 863)
         Me.Controls.Add(Me.btnImportPiece)
         Me.Controls.Add(Me.btnImportFace)

@@ -29,7 +29,7 @@ Partial Class Lib_frmBGM
         'Lib_frmBGM
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(219, 147)
         Me.Name = "Lib_frmBGM"
         Me.Text = "Lib_frmBGM"

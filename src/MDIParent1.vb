@@ -7,12 +7,14 @@ Public Class MDIParent1
         If Dir(Application.StartupPath & "\GameData", vbDirectory) = "" Then
             MsgBox("GameDataフォルダがありません。GameDataフォルダとStartGame.exeを同じフォルダにおいてください。")
             Me.Close()
+            Exit Sub
         End If
 
         '二重起動している場合はアプリケーションを終了する
         If Lib_mod.PrevInstance Then
             MsgBox("SimuTak is still running. You can't run more than one instance of SimuTak.")
             Me.Close()
+            Exit Sub
         End If
 
         '起動中は「少々お待ちください」の画面を表示しておく

@@ -86,7 +86,7 @@ Partial Class frmDebug
         'frmDebug
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1296, 566)
         Me.Controls.Add(Me.btnItemCPlayers)
         Me.Controls.Add(Me.btnMagicRecovery)

@@ -82,7 +82,7 @@ Partial Class frmSaveLoad
         'frmSaveLoad
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 514)
         Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.btnLoadFileAuto)

@@ -60,7 +60,7 @@ Partial Class frmVideo2
         'frmVideo2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 863)
         Me.ControlBox = False
         Me.Controls.Add(Me.lblVolume)

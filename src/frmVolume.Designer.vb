@@ -115,7 +115,7 @@ Partial Class frmVolume
         'frmVolume
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(313, 232)
         Me.Controls.Add(Me.lblAnime)
         Me.Controls.Add(Me.tb_Anime)

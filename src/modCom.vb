@@ -102,12 +102,25 @@ Module modCom
     Public PLAYER = False
     Public FIRST_SCRIPT_FILE = "Scenario01_0001_01_DramaScript.txt"
 
+    'C_frmNoteNarrationの区分
+    Enum FORM_NARRAITON_NOTE
+        NOTE = 1
+        NARAITON = 2
+    End Enum
+
+    'C_frmMagicの区分
+    Enum FORM_MAGIC
+        WAZA = 1
+        ATTACK = 2
+        RECOVER = 3
+    End Enum
+
     ''' <summary>
     ''' commonエラーメッセージ
     ''' </summary>
     ''' <remarks></remarks>
     Sub ErrMsg(ByRef txt As String, ByRef path As String)
-
+        MsgBox(txt & vbCrLf & path)
     End Sub
 
     ''' <summary>
@@ -135,7 +148,8 @@ Module modCom
         Dim Kbn As String
 
         ' sP1 and sP2 are joined with no separator, so sP1 must end with a path separator.
-        Filename = Trim(sP1) & Trim(sP2)
+        ' Image.FromFile takes only the platform's own separator.
+        Filename = Replace(Trim(sP1) & Trim(sP2), "\", IO.Path.DirectorySeparatorChar)
         Kbn = Trim(oIn.GetType.Name)
         ' The control kind is chosen by the first three letters of the runtime type name. Forms
         ' must have class names starting "frm" or "MDI"; types matching no case are left

@@ -47,6 +47,8 @@ Module modComCopyOfFile
         clsMasterUnitType = New clsMaster(FILE_MASTER_UNIT_TYPE)
         clsMasterSex = New clsMaster(FILE_MASTER_SEX)
         clsMasterConvertTerms = New clsMaster(FILE_MASTER_CONVERT_TERMS)
+        ' clsUnit3 sums the equipped items as it loads, so the equipped table comes first.
+        clsItemEquippedPlayres = New clsItemE(PATH_FILE_START_GAME & FILE_ITEM_EQUIPPED_PLAYRES)
         clsUnitMaster = New clsUnit3(FILE_UNIT_MASTER)
         clsItemConsumableMaster = New clsItemC(FILE_MASTER_ITEM_CONSUMABLE)
         clsItemEquipmentMaster = New clsItemE(FILE_MASTER_ITEM_EQUIPMENT)
@@ -65,7 +67,6 @@ Module modComCopyOfFile
         ' in a backslash.
         clsItemCPlayres = New clsItemC(PATH_FILE_START_GAME & FILE_ITEM_C_PLAYRES)
         clsItemEPlayres = New clsItemE(PATH_FILE_START_GAME & FILE_ITEM_E_PLAYRES)
-        clsItemEquippedPlayres = New clsItemE(PATH_FILE_START_GAME & FILE_ITEM_EQUIPPED_PLAYRES)
         clsUnitPlayres = New clsUnit3(PATH_FILE_START_GAME & FILE_UNIT_PLAYRES)
         clsMoneyPlayres = New clsMoney(PATH_FILE_START_GAME & FILE_MONEY)
         clsMatterAttack = New clsMagic2(PATH_FILE_START_GAME & FILE_MATTER_ATTACK_PLAYRES)

@@ -1,0 +1,153 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports SimuTukuReru
+
+''' <summary>
+''' Runs the program as it starts itself (My.MyApplication, whose main form is MDIParent1) on a UI
+''' thread of its own, on the GameData shipped beside it. Every test begins with that GameData as
+''' it was shipped and with the title screen shown.
+''' </summary>
+Public Class AppFixture
+    Implements IDisposable
+
+    Public Shared ReadOnly GameData As String = Path.Combine(Application.StartupPath, "GameData")
+    Private Shared ReadOnly Shipped As String = Path.Combine(Path.GetTempPath(), "SimuTakShipped" & Process.GetCurrentProcess().Id)
+    ' SetPath prefixes these once a start; a restart begins from the values before it.
+    Private Shared ReadOnly InitialPaths As New Dictionary(Of FieldInfo, Object)
+    Private Shared main As Form
+    Private Shared uiThread As Thread
+
+    Public Sub New()
+        Directory.CreateDirectory(Shipped)
+        CopyTree(GameData, Shipped)
+        For Each f As FieldInfo In GetType(modComPath).GetFields()
+            InitialPaths(f) = f.GetValue(Nothing)
+        Next
+        Start()
+    End Sub
+
+    Public Shared Sub Start()
+        For Each kv In InitialPaths
+            If Not kv.Key.FieldType.IsArray Then kv.Key.SetValue(Nothing, kv.Value)
+        Next
+        main = Nothing
+        uiThread = New Thread(Sub()
+                                  Dim app As New SimuTukuReru.My.MyApplication
+                                  app.Run(New String() {})
+                              End Sub)
+        uiThread.SetApartmentState(ApartmentState.STA)
+        uiThread.IsBackground = True
+        uiThread.Start()
+        Dim limit As Date = Now.AddSeconds(30)
+        Do While main Is Nothing
+            If Now > limit Then Throw New TimeoutException("MDIParent1 did not start")
+            Thread.Sleep(100)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                If TypeOf f Is MDIParent1 AndAlso f.IsHandleCreated Then main = f
+            Next
+        Loop
+        ' The title is ready once MDIParent1's timer has run frmTitle.FormLoad2 and closed the loading window.
+        WaitUntil(Function() Forms.frmTitle.btnNewGame.Text <> "" AndAlso Not Application.OpenForms.Cast(Of Form).Any(Function(f) TypeOf f Is frmLoadingData))
+    End Sub
+
+    ''' <summary>The program's own forms (My.Forms), as the UI thread sees them.</summary>
+    Friend Shared ReadOnly Property Forms As SimuTukuReru.My.MyProject.MyForms
+        Get
+            Return SimuTukuReru.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property Running As Boolean
+        Get
+            Return uiThread.IsAlive
+        End Get
+    End Property
+
+    Public Shared Function Ui(Of T)(f As Func(Of T)) As T
+        Return CType(main.Invoke(f), T)
+    End Function
+
+    Public Shared Sub Ui(a As Action)
+        main.Invoke(a)
+    End Sub
+
+    ''' <summary>For a click that opens a modal window: it goes on while the test waits.</summary>
+    Public Shared Sub UiAsync(a As Action)
+        main.BeginInvoke(a)
+    End Sub
+
+    Public Shared Sub WaitUntil(cond As Func(Of Boolean), Optional seconds As Integer = 20)
+        Dim limit As Date = Now.AddSeconds(seconds)
+        Do Until Ui(cond)
+            If Now > limit Then Throw New TimeoutException("condition not reached")
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
+    ''' <summary>The open modal window of the given type, once it is shown.</summary>
+    Public Shared Function WaitForModal(typeName As String) As Form
+        Dim found As Form = Nothing
+        WaitUntil(Function()
+                      found = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = typeName AndAlso f.Visible)
+                      Return found IsNot Nothing
+                  End Function)
+        Return found
+    End Function
+
+    ''' <summary>Answers the MsgBox that is open with the given button, and returns its text.</summary>
+    Public Shared Function AnswerMsgBox(answer As DialogResult) As String
+        Dim box As Form = WaitForModal("MessageBoxForm")
+        Return Ui(Function()
+                      Dim text As String = String.Join(" ", box.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & box.Text
+                      Dim m = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                      If m IsNot Nothing Then text = CStr(m.GetValue(box))
+                      box.DialogResult = answer
+                      Return text
+                  End Function)
+    End Function
+
+    ''' <summary>Puts back the shipped GameData, reloads the tables and shows the title.</summary>
+    Public Shared Sub Reset()
+        If Not Running Then Start()
+        Ui(Sub()
+               For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                   If f.Modal Then f.Close()
+               Next
+               RestoreGameData()
+               modComCopyOfFile.FileToHash()
+               modCom.sNextScriptFile = ""
+               Forms.frmTitle.FormLoad2()
+           End Sub)
+    End Sub
+
+    Private Shared Sub RestoreGameData()
+        Directory.Delete(GameData, True)
+        CopyTree(Shipped, GameData)
+    End Sub
+
+    Private Shared Sub CopyTree(src As String, dst As String)
+        Directory.CreateDirectory(dst)
+        For Each d As String In Directory.GetDirectories(src, "*", SearchOption.AllDirectories)
+            Directory.CreateDirectory(dst & d.Substring(src.Length))
+        Next
+        For Each f As String In Directory.GetFiles(src, "*", SearchOption.AllDirectories)
+            File.Copy(f, dst & f.Substring(src.Length), True)
+        Next
+    End Sub
+
+    Public Shared Function ReadLines(relative As String) As String()
+        Return File.ReadAllLines(Path.Combine(GameData, relative))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Running Then Ui(Sub() main.Close())
+        RestoreGameData()
+        Directory.Delete(Shipped, True)
+    End Sub
+End Class
+
+<CollectionDefinition("App")>
+Public Class AppCollection
+    Implements ICollectionFixture(Of AppFixture)
+End Class

@@ -1,0 +1,27 @@
+Imports SimuTukuReru
+Imports SimuTukuReru.Tests.AppFixture
+
+<Collection("App")>
+Public Class StartTests
+
+    Public Sub New()
+        Reset()
+    End Sub
+
+    <Fact>
+    Public Sub TheProgramOpensOnTheTitleWithTheTitleScriptTexts()
+        Dim texts = Ui(Function() {Forms.frmTitle.btnNewGame.Text, Forms.frmTitle.btnLoad.Text, Forms.frmTitle.btnShutDown.Text})
+        Assert.Equal({"New Game", "Load", "Shut Down"}, texts)
+        Assert.True(Ui(Function() Forms.frmTitle.WindowState = FormWindowState.Maximized AndAlso Forms.frmTitle.btnCreator.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub ShutDownEndsTheProgram()
+        Ui(Sub() Forms.frmTitle.btnShutDown.PerformClick())
+        Dim limit As Date = Now.AddSeconds(20)
+        Do While Running AndAlso Now < limit
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.False(Running)
+    End Sub
+End Class
