@@ -15,7 +15,8 @@ Public Class AppFixture
     Private Shared ReadOnly Shipped As String = Path.Combine(Path.GetTempPath(), "SimuTakShipped" & Process.GetCurrentProcess().Id)
     ' SetPath prefixes these once a start; a restart begins from the values before it.
     Private Shared ReadOnly InitialPaths As New Dictionary(Of FieldInfo, Object)
-    Private Shared main As Form
+    ' A control of the UI thread, through which the tests run their steps there.
+    Private Shared invoker As Control
     Private Shared uiThread As Thread
 
     Public Sub New()
@@ -31,24 +32,23 @@ Public Class AppFixture
         For Each kv In InitialPaths
             If Not kv.Key.FieldType.IsArray Then kv.Key.SetValue(Nothing, kv.Value)
         Next
-        main = Nothing
+        invoker = Nothing
         uiThread = New Thread(Sub()
+                                  Dim c As New Control
+                                  c.CreateControl()
+                                  invoker = c
                                   Dim app As New SimuTukuReru.My.MyApplication
                                   app.Run(New String() {})
                               End Sub)
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.IsBackground = True
         uiThread.Start()
-        Dim limit As Date = Now.AddSeconds(30)
-        Do While main Is Nothing
-            If Now > limit Then Throw New TimeoutException("MDIParent1 did not start")
-            Thread.Sleep(100)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                If TypeOf f Is MDIParent1 AndAlso f.IsHandleCreated Then main = f
-            Next
+        Do While invoker Is Nothing
+            Thread.Sleep(50)
         Loop
         ' The title is ready once MDIParent1's timer has run frmTitle.FormLoad2 and closed the loading window.
-        WaitUntil(Function() Forms.frmTitle.btnNewGame.Text <> "" AndAlso Not Application.OpenForms.Cast(Of Form).Any(Function(f) TypeOf f Is frmLoadingData))
+        WaitUntil(Function() Application.OpenForms.OfType(Of frmTitle).Any() AndAlso Forms.frmTitle.btnNewGame.Text <> "" AndAlso
+                      Not Application.OpenForms.OfType(Of frmLoadingData).Any(), 60)
     End Sub
 
     ''' <summary>The program's own forms (My.Forms), as the UI thread sees them.</summary>
@@ -65,16 +65,16 @@ Public Class AppFixture
     End Property
 
     Public Shared Function Ui(Of T)(f As Func(Of T)) As T
-        Return CType(main.Invoke(f), T)
+        Return CType(invoker.Invoke(f), T)
     End Function
 
     Public Shared Sub Ui(a As Action)
-        main.Invoke(a)
+        invoker.Invoke(a)
     End Sub
 
     ''' <summary>For a click that opens a modal window: it goes on while the test waits.</summary>
     Public Shared Sub UiAsync(a As Action)
-        main.BeginInvoke(a)
+        invoker.BeginInvoke(a)
     End Sub
 
     Public Shared Sub WaitUntil(cond As Func(Of Boolean), Optional seconds As Integer = 20)
@@ -141,7 +141,7 @@ Public Class AppFixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Running Then Ui(Sub() main.Close())
+        If Running Then Ui(Sub() Forms.MDIParent1.Close())
         RestoreGameData()
         Directory.Delete(Shipped, True)
     End Sub
@@ -151,3 +151,15 @@ End Class
 Public Class AppCollection
     Implements ICollectionFixture(Of AppFixture)
 End Class
+
+Public Module Clicks
+    ''' <summary>A user's click on a control that has no PerformClick (a label, a picture).</summary>
+    Public Sub ClickOn(c As Control)
+        c.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The release of the mouse on a control, as after dragging a slider.</summary>
+    Public Sub MouseUpOn(c As Control)
+        c.GetType().GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+    End Sub
+End Module
