@@ -227,9 +227,20 @@ Public Class clsUnit3
 
     End Sub
 	Public Sub HashToFile()				'ハッシュ→ファイル		ファイルを新しく作成
+        _HashToFile(FilePath)
+    End Sub
+
+    ''' <summary>
+    ''' Writes to another path without changing FilePath, which later saves still use.
+    ''' </summary>
+    Public Sub HashToFile(ByRef sFilePath As String)
+        _HashToFile(sFilePath)
+    End Sub
+
+    Private Sub _HashToFile(ByRef sFP As String)
         Dim Pc As Integer = FreeFile()
         ' OpenMode.Output replaces the whole file with the rows held in memory.
-        FileOpen(Pc, FilePath, OpenMode.Output)
+        FileOpen(Pc, sFP, OpenMode.Output)
         Dim f As String
         For i As Integer = 0 To LastIndex
             ' Rows with a blank ID are not written, so after the next load the rows after them

@@ -543,7 +543,7 @@ Public Class frmCampe
                 End With
 
                 CloseFrm(Me)
-                Call frmUnit.FormLoad9(clsUnitPlayres.ID(i), True)
+                Call frmUnit.FormLoad9("", True)
                 Exit Sub
             End If
         End If

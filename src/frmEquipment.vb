@@ -409,7 +409,7 @@ Public Class frmEquipment
         Else
             Call PlaySE(SE_ITEM_LIST)
             Call Me.ShowDetail2(Me.lblEquippedItemID.Text, clsItemEquippedPlayres)
-            Call Me.DrowStatusList(Me.parameterUnitID)
+            Call Me.DrowStatusList(Me.lblEquippedItemID.Text)
         End If
 
     End Sub
@@ -576,6 +576,8 @@ Public Class frmEquipment
 
 
         End With
+        ' The slot was set before the item was in the equipped table, so the totals are summed again.
+        clsUnitPlayres.SumStatus1(indexUnit)
 
 
         With clsItemEPlayres
