@@ -7,7 +7,7 @@ Partial Public Class C_frmDrama
     ''' and reloads the scenario main list.
     ''' </summary>
     Private Sub C_frmDrama_FormClosing(ByVal sender As Object, _
-          ByVal e As System.Windows.Forms.FormClosingEventArgs)
+          ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim selectScript() As String
         Dim nextScenario As String
         Dim nextEpisode As String

@@ -10,7 +10,7 @@ Partial Public Class C_frmDrama
     Inherits System.Windows.Forms.Form
 
 #Region "frmDrama_Load"
-    Private Sub C_frmDrama_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C_frmDrama_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '↓初期表示するラベル表示
         lblScenario.Text = Pad0(parameterScenario, 2)
         lblEpisode.Text = Pad0(parameterEpisode, 4)
@@ -377,19 +377,19 @@ Partial Public Class C_frmDrama
 #End Region
 
 #Region "種別選択 VO NA TI"
-    Private Sub kbnVO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub kbnVO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kbnVO.CheckedChanged
         If kbnVO.Checked = True Then
             lblKbn.Text = "VO"
         End If
     End Sub
 
-    Private Sub kbnNA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub kbnNA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kbnNA.CheckedChanged
         If kbnNA.Checked = True Then
             lblKbn.Text = "NA"
         End If
     End Sub
 
-    Private Sub kbnTI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub kbnTI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kbnTI.CheckedChanged
         If kbnTI.Checked = True Then
             lblKbn.Text = "TI"
         End If
@@ -487,11 +487,11 @@ Partial Public Class C_frmDrama
 #End Region
 
 #Region "ctrl+A"
-    Private Sub txtTxt_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtTxt_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtTxt.KeyDown
         CtrlA(txtTxt, eventArgs)
     End Sub
 
-    Private Sub txtChangeNote_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtChangeNote_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtChangeNote.KeyDown
         CtrlA(txtChangeNote, eventArgs)
     End Sub
 #End Region

@@ -359,7 +359,7 @@ Public Class C_frmSelect
 
         lblNextForm.Text = "DO"
         ' A target in another scenario always starts at episode 0001, No 01 of that scenario.
-        lblNextScriptFile.Text = MakeScriptFileName("DO", txtNextScenario.Text, "0001", "01") & vbTab
+        lblNextScriptFile.Text = MakeScriptFileName("DO", txtNextScenario.Text, "0001", "01")
     End Sub
     '-----------------------------------------------------------------------------
     Private Sub btnImportBGI_Click_1(sender As Object, e As EventArgs) Handles btnImportBGI.Click

@@ -12,7 +12,10 @@ Public Class AppFixture
     Implements IDisposable
 
     Public Shared ReadOnly GameData As String = Path.Combine(Application.StartupPath, "GameData")
-    Private Shared ReadOnly Shipped As String = Path.Combine(Path.GetTempPath(), "SimuTakShipped" & Process.GetCurrentProcess().Id)
+    ' The tests are built beside the program in src/bin/Debug: src/GameData is the data as shipped.
+    Private Shared ReadOnly Shipped As String = Path.GetFullPath(Path.Combine(Application.StartupPath, "..", "..", "GameData"))
+    ' The folders of the built GameData, the empty ones that the build makes among them.
+    Private Shared Folders As String()
     ' SetPath prefixes these once a start; a restart begins from the values before it.
     Private Shared ReadOnly InitialPaths As New Dictionary(Of FieldInfo, Object)
     ' A control of the UI thread, through which the tests run their steps there.
@@ -20,8 +23,8 @@ Public Class AppFixture
     Private Shared uiThread As Thread
 
     Public Sub New()
-        Directory.CreateDirectory(Shipped)
-        CopyTree(GameData, Shipped)
+        Folders = Directory.GetDirectories(GameData, "*", SearchOption.AllDirectories).Select(Function(d) d.Substring(GameData.Length)).ToArray()
+        RestoreGameData()
         For Each f As FieldInfo In GetType(modComPath).GetFields()
             InitialPaths(f) = f.GetValue(Nothing)
         Next
@@ -64,12 +67,18 @@ Public Class AppFixture
         End Get
     End Property
 
+    ''' <summary>Runs a step on the UI thread; a step that does not end (a window left waiting) fails.</summary>
     Public Shared Function Ui(Of T)(f As Func(Of T)) As T
-        Return CType(invoker.Invoke(f), T)
+        Dim r As IAsyncResult = invoker.BeginInvoke(f)
+        If Not r.AsyncWaitHandle.WaitOne(30000) Then Throw New TimeoutException("the UI thread did not answer")
+        Return CType(invoker.EndInvoke(r), T)
     End Function
 
     Public Shared Sub Ui(a As Action)
-        invoker.Invoke(a)
+        Ui(Function()
+               a()
+               Return True
+           End Function)
     End Sub
 
     ''' <summary>For a click that opens a modal window: it goes on while the test waits.</summary>
@@ -111,8 +120,11 @@ Public Class AppFixture
     Public Shared Sub Reset()
         If Not Running Then Start()
         Ui(Sub()
-               For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                   If f.Modal Then f.Close()
+               ' Windows left open by the last test; closing one may show another (the Creator's menu).
+               For i As Integer = 1 To 5
+                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                       If Not f.IsMdiChild AndAlso Not TypeOf f Is MDIParent1 Then f.Close()
+                   Next
                Next
                RestoreGameData()
                modComCopyOfFile.FileToHash()
@@ -123,6 +135,9 @@ Public Class AppFixture
 
     Private Shared Sub RestoreGameData()
         Directory.Delete(GameData, True)
+        For Each d As String In Folders
+            Directory.CreateDirectory(GameData & d)
+        Next
         CopyTree(Shipped, GameData)
     End Sub
 
@@ -143,7 +158,6 @@ Public Class AppFixture
     Public Sub Dispose() Implements IDisposable.Dispose
         If Running Then Ui(Sub() Forms.MDIParent1.Close())
         RestoreGameData()
-        Directory.Delete(Shipped, True)
     End Sub
 End Class
 
