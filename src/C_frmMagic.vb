@@ -130,7 +130,7 @@ Public Class C_frmMagic
             Call .AddOrUpdateRecord(
             Me.txtID.Text,
             Me.txtName.Text,
-            Me.txtNote.Text,
+            Replace(Me.txtNote.Text, vbCrLf, "<BR>"),
             Me.txtPoworCorrectionValue.Text,
             Me.txtMagicPoworCorrectionValue.Text,
             Me.txtMPConsumption.Text,
@@ -224,7 +224,7 @@ Public Class C_frmMagic
             ' whatever the last pick or clear left.
             Me.txtID.Text = .ID(Index)
             Me.txtName.Text = .Name(Index)
-            Me.txtNote.Text = .Note(Index)
+            Me.txtNote.Text = Replace(.Note(Index), "<BR>", vbCrLf)
             Me.txtPoworCorrectionValue.Text = .PoworCorrectionValue(Index)							'【攻撃物理魔法】攻撃力補正値
             Me.txtMagicPoworCorrectionValue.Text = .MagicPoworCorrectionValue(Index)			'【攻撃物理魔法】魔法攻撃力補正値
             Me.txtMPConsumption.Text = .MPConsumption(Index)										'【攻撃物理魔法】MP消費

@@ -93,8 +93,8 @@ Public Class C_frmMenu
         On Error Resume Next
 
         Dim i As Integer
-        ' Indexes 0 through 10 inclusive, so eleven save slot paths are cleared.
-        For i = 0 To 10
+        ' The save slots 1 through 10.
+        For i = 1 To 10
             ' Only .txt files are removed from each slot folder.
             Kill(aryPATH_FILE_SAVED(i) & "*.txt")
         Next
