@@ -176,4 +176,24 @@ Public Module Clicks
     Public Sub MouseUpOn(c As Control)
         c.GetType().GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
     End Sub
+
+    ''' <summary>A user's pick of a row in a list: focus, selection and the release of the mouse.</summary>
+    Public Sub Pick(lv As ListView, text As String)
+        Pick(lv, lv.Items.Cast(Of ListViewItem).First(Function(i) i.Text = text).Index)
+    End Sub
+
+    Public Sub Pick(lv As ListView, index As Integer)
+        lv.Items(index).Focused = True
+        lv.Items(index).Selected = True
+        MouseUpOn(lv)
+    End Sub
+
+    ''' <summary>A game screen is shown when it is maximized in MDIParent1.</summary>
+    Public Function Shown(f As Form) As Boolean
+        Return f.WindowState = FormWindowState.Maximized
+    End Function
+
+    Public Function IsOpen(Of T As Form)() As Boolean
+        Return Application.OpenForms.OfType(Of T).Any()
+    End Function
 End Module

@@ -15,20 +15,9 @@ Public Class CampTests
         Ui(Sub() Forms.frmSelect.btn1.PerformClick())
     End Sub
 
-    Private Shared Function Shown(f As Form) As Boolean
-        Return f.WindowState = FormWindowState.Maximized
-    End Function
-
     Private Shared Function Unit(id As String) As Integer
         Return clsUnitPlayres.getIndexFromID(id)
     End Function
-
-    Private Shared Sub Pick(lv As ListView, text As String)
-        Dim item As ListViewItem = lv.Items.Cast(Of ListViewItem).First(Function(i) i.Text = text)
-        item.Focused = True
-        item.Selected = True
-        MouseUpOn(lv)
-    End Sub
 
     ''' <summary>Clicks a control whose click shows frmMsg, and returns the message after closing it.</summary>
     Private Shared Function ClickForMessage(click As Action) As String

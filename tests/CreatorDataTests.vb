@@ -11,16 +11,6 @@ Public Class CreatorDataTests
         Ui(Sub() Forms.frmTitle.btnCreator.PerformClick())
     End Sub
 
-    Private Shared Function IsOpen(Of T As Form)() As Boolean
-        Return Application.OpenForms.OfType(Of T).Any()
-    End Function
-
-    Private Shared Sub Pick(lv As ListView, text As String)
-        Dim item As ListViewItem = lv.Items.Cast(Of ListViewItem).First(Function(i) i.Text = text)
-        item.Focused = True
-        item.Selected = True
-    End Sub
-
     ''' <summary>Picks a record in the shared master list that a picker button opened.</summary>
     Private Shared Sub PickFromList(text As String)
         Pick(Forms.C_frmMasterList.lv_List, text)

@@ -10,10 +10,6 @@ Public Class CreatorScenarioTests
         Ui(Sub() Forms.frmTitle.btnCreator.PerformClick())
     End Sub
 
-    Private Shared Function IsOpen(Of T As Form)() As Boolean
-        Return Application.OpenForms.OfType(Of T).Any()
-    End Function
-
     Private Shared Sub OpenScenario(text As String)
         Ui(Sub()
                Forms.C_frmMenu.txtScenario.Text = text
@@ -29,11 +25,6 @@ Public Class CreatorScenarioTests
                lv.Items.Cast(Of ListViewItem).First(Function(i) i.Text = part).Selected = True
                Forms.C_frmScenarioMain.btnEdit.PerformClick()
            End Sub)
-    End Sub
-
-    Private Shared Sub Pick(lv As ListView, index As Integer)
-        lv.Items(index).Focused = True
-        lv.Items(index).Selected = True
     End Sub
 
     Private Shared Function Fields(relative As String) As String()()

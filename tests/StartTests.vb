@@ -13,6 +13,8 @@ Public Class StartTests
         Dim texts = Ui(Function() {Forms.frmTitle.btnNewGame.Text, Forms.frmTitle.btnLoad.Text, Forms.frmTitle.btnShutDown.Text})
         Assert.Equal({"New Game", "Load", "Shut Down"}, texts)
         Assert.True(Ui(Function() Forms.frmTitle.WindowState = FormWindowState.Maximized AndAlso Forms.frmTitle.btnCreator.Visible))
+        ' The pictures that SetBGI loads from GameData: the background and the volume label.
+        Assert.True(Ui(Function() Forms.frmTitle.BackgroundImage IsNot Nothing AndAlso Forms.frmTitle.lblVolume.Image IsNot Nothing))
     End Sub
 
     <Fact>

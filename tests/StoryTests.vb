@@ -10,10 +10,6 @@ Public Class StoryTests
         Ui(Sub() Forms.frmTitle.btnNewGame.PerformClick())
     End Sub
 
-    Private Shared Function Shown(f As Form) As Boolean
-        Return f.WindowState = FormWindowState.Maximized
-    End Function
-
     ''' <summary>Clicks the drama screen until the select screen is up.</summary>
     Private Shared Sub ClickThroughFirstDrama()
         For i As Integer = 1 To 5
