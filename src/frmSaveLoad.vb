@@ -248,15 +248,8 @@ Public Class frmSaveLoad
         '****************************
         ' UnitP
         '****************************
-        ' The slot's own tables; the equipped items first, as the units' totals read them.
-        clsItemEquippedPlayres = New clsItemE(path & FILE_ITEM_EQUIPPED_PLAYRES)
-        clsUnitPlayres = New clsUnit3(path & FILE_UNIT_PLAYRES)
-        clsItemCPlayres = New clsItemC(path & FILE_ITEM_C_PLAYRES)
-        clsItemEPlayres = New clsItemE(path & FILE_ITEM_E_PLAYRES)
-        clsMoneyPlayres = New clsMoney(path & FILE_MONEY)
-        clsMatterAttack = New clsMagic2(path & FILE_MATTER_ATTACK_PLAYRES)
-        clsMagicAttack = New clsMagic2(path & FILE_MAGIC_ATTACK_PLAYRES)
-        clsMagicRecovery = New clsMagic2(path & FILE_MAGIC_RECOVERY_PLAYRES)
+        ' The slot's own tables.
+        Call PlayresToHash(path)
 
         Me.Close()
         Return 1

@@ -47,8 +47,10 @@ Module modComCopyOfFile
         clsMasterUnitType = New clsMaster(FILE_MASTER_UNIT_TYPE)
         clsMasterSex = New clsMaster(FILE_MASTER_SEX)
         clsMasterConvertTerms = New clsMaster(FILE_MASTER_CONVERT_TERMS)
-        ' clsUnit3 sums the equipped items as it loads, so the equipped table comes first.
-        clsItemEquippedPlayres = New clsItemE(PATH_FILE_START_GAME & FILE_ITEM_EQUIPPED_PLAYRES)
+        ' Player data comes from the start-game folder, so these hold a new game's starting state.
+        ' The bare file names carry no folder of their own and rely on PATH_FILE_START_GAME ending
+        ' in a backslash. They come before clsUnitMaster, which sums the equipped items as it loads.
+        Call PlayresToHash(PATH_FILE_START_GAME)
         clsUnitMaster = New clsUnit3(FILE_UNIT_MASTER)
         clsItemConsumableMaster = New clsItemC(FILE_MASTER_ITEM_CONSUMABLE)
         clsItemEquipmentMaster = New clsItemE(FILE_MASTER_ITEM_EQUIPMENT)
@@ -62,17 +64,21 @@ Module modComCopyOfFile
         clsFrmMsg = New clsMaster(FILE_MSG_SCRIPT)
         clsTitleScript = New clsMaster(FILE_TITLE_SCRIPT)
 
-        ' Player data comes from the start-game folder, so these hold a new game's starting state.
-        ' The bare file names carry no folder of their own and rely on PATH_FILE_START_GAME ending
-        ' in a backslash.
-        clsItemCPlayres = New clsItemC(PATH_FILE_START_GAME & FILE_ITEM_C_PLAYRES)
-        clsItemEPlayres = New clsItemE(PATH_FILE_START_GAME & FILE_ITEM_E_PLAYRES)
-        clsUnitPlayres = New clsUnit3(PATH_FILE_START_GAME & FILE_UNIT_PLAYRES)
-        clsMoneyPlayres = New clsMoney(PATH_FILE_START_GAME & FILE_MONEY)
-        clsMatterAttack = New clsMagic2(PATH_FILE_START_GAME & FILE_MATTER_ATTACK_PLAYRES)
-        clsMagicAttack = New clsMagic2(PATH_FILE_START_GAME & FILE_MAGIC_ATTACK_PLAYRES)
-        clsMagicRecovery = New clsMagic2(PATH_FILE_START_GAME & FILE_MAGIC_RECOVERY_PLAYRES)
+    End Sub
 
+    ''' <summary>
+    ''' Loads the player's tables from one folder: the start-game folder or a save slot.
+    ''' </summary>
+    Public Sub PlayresToHash(ByRef sPath As String)
+        ' clsUnit3 sums the equipped items as it loads, so the equipped table comes first.
+        clsItemEquippedPlayres = New clsItemE(sPath & FILE_ITEM_EQUIPPED_PLAYRES)
+        clsItemCPlayres = New clsItemC(sPath & FILE_ITEM_C_PLAYRES)
+        clsItemEPlayres = New clsItemE(sPath & FILE_ITEM_E_PLAYRES)
+        clsUnitPlayres = New clsUnit3(sPath & FILE_UNIT_PLAYRES)
+        clsMoneyPlayres = New clsMoney(sPath & FILE_MONEY)
+        clsMatterAttack = New clsMagic2(sPath & FILE_MATTER_ATTACK_PLAYRES)
+        clsMagicAttack = New clsMagic2(sPath & FILE_MAGIC_ATTACK_PLAYRES)
+        clsMagicRecovery = New clsMagic2(sPath & FILE_MAGIC_RECOVERY_PLAYRES)
     End Sub
 
 
