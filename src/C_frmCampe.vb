@@ -293,7 +293,7 @@ Public Class C_frmCampe
                 ' A line break becomes "<BR>" because each record is one line of the file. The
                 ' selection handler turns it back. The text must stay free of tabs, since the line
                 ' is split on them.
-                tmpLine = tmpLine & Replace(txtTxt.Text, vbCrLf, "<BR>") & vbTab
+                tmpLine = tmpLine & Replace(Replace(txtTxt.Text, vbCrLf, "<BR>"), vbLf, "<BR>") & vbTab
                 tmpLine = tmpLine & vbTab
                 tmpLine = tmpLine & vbTab
                 tmpLine = tmpLine & ""
@@ -362,7 +362,7 @@ Public Class C_frmCampe
                 tmpLine = tmpLine & vbTab
                 tmpLine = tmpLine & txtFontSize.Text & vbTab
                 tmpLine = tmpLine & vbTab
-                tmpLine = tmpLine & Replace(txtTxt.Text, vbCrLf, "<BR>") & vbTab
+                tmpLine = tmpLine & Replace(Replace(txtTxt.Text, vbCrLf, "<BR>"), vbLf, "<BR>") & vbTab
                 Select Case lblKbn.Text
                     Case "Campe_NE"
 
@@ -547,6 +547,16 @@ Public Class C_frmCampe
         C_frmMasterList.parameterObjID = lblUnitCompulsorySallyID
         C_frmMasterList.parameterObjData = UnitCompulsorySallyName
         C_frmMasterList.Show()
+    End Sub
+
+    Private Sub btnClearUnitAbleToSally_Click(sender As System.Object, e As System.EventArgs) Handles btnClearUnitAbleToSally.Click
+        lblUnitAbleToSallyID.Text = ""
+        lblUnitAbleToSallyName.Text = ""
+    End Sub
+
+    Private Sub btnClearUnitCompulsorySally_Click(sender As System.Object, e As System.EventArgs) Handles btnClearUnitCompulsorySally.Click
+        lblUnitCompulsorySallyID.Text = ""
+        UnitCompulsorySallyName.Text = ""
     End Sub
 
     Private Sub btnBGMStop_Click(sender As System.Object, e As System.EventArgs) Handles btnBGMStop.Click

@@ -261,7 +261,7 @@ Partial Public Class C_frmDrama
                 ' CR LF becomes <BR> so the text stays on one row. For example, "a" CR LF "b" is
                 ' stored as a<BR>b, and selection turns it back. A tab in the text is written as
                 ' is and would add a field.
-                StrTemp = StrTemp & VB.Replace(txtTxt.Text, vbCrLf, "<BR>") & ControlChars.Tab
+                StrTemp = StrTemp & VB.Replace(VB.Replace(txtTxt.Text, vbCrLf, "<BR>"), vbLf, "<BR>") & ControlChars.Tab
             Case "NA"
                 StrTemp = StrTemp & lblFace.Text & ControlChars.Tab
                 StrTemp = StrTemp & txtName.Text & ControlChars.Tab
@@ -269,7 +269,7 @@ Partial Public Class C_frmDrama
                 StrTemp = StrTemp & lblConfNoteID.Text & ControlChars.Tab
                 StrTemp = StrTemp & txtFontSize.Text & ControlChars.Tab
                 StrTemp = StrTemp & ControlChars.Tab
-                StrTemp = StrTemp & VB.Replace(txtTxt.Text, vbCrLf, "<BR>") & ControlChars.Tab
+                StrTemp = StrTemp & VB.Replace(VB.Replace(txtTxt.Text, vbCrLf, "<BR>"), vbLf, "<BR>") & ControlChars.Tab
             Case "TI"
                 StrTemp = StrTemp & ControlChars.Tab
                 StrTemp = StrTemp & ControlChars.Tab
@@ -287,7 +287,7 @@ Partial Public Class C_frmDrama
         StrTemp = StrTemp & lblChangeUnitID.Text & ControlChars.Tab
         StrTemp = StrTemp & txtChangeName.Text & ControlChars.Tab
         StrTemp = StrTemp & txtChangePosition.Text & ControlChars.Tab
-        StrTemp = StrTemp & VB.Replace(txtChangeNote.Text, vbCrLf, "<BR>") & ControlChars.Tab
+        StrTemp = StrTemp & VB.Replace(VB.Replace(txtChangeNote.Text, vbCrLf, "<BR>"), vbLf, "<BR>") & ControlChars.Tab
         StrTemp = StrTemp & lblChangeImg.Text & ControlChars.Tab
         StrTemp = StrTemp & lblChangeSexID.Text & ControlChars.Tab
         StrTemp = StrTemp & lblChangeJobID.Text & ControlChars.Tab

@@ -115,7 +115,7 @@ Public Class C_frmItemC
             ' Line breaks in the note are stored as "<BR>" and turned back when a row is shown.
             ' The fixed "9999" and the empty strings are passed on every save, whatever the record
             ' held before.
-            Call .AddOrUpdateRecord(txtID.Text, txtName.Text, "", Replace(txtNote.Text, vbCrLf, "<BR>"), lblImg.Text, lblSexID.Text, txtPrice.Text, "9999", lblJobID.Text, lblHealthID.Text, lblUnitID.Text, _
+            Call .AddOrUpdateRecord(txtID.Text, txtName.Text, "", Replace(Replace(txtNote.Text, vbCrLf, "<BR>"), vbLf, "<BR>"), lblImg.Text, lblSexID.Text, txtPrice.Text, "9999", lblJobID.Text, lblHealthID.Text, lblUnitID.Text, _
                                     txtLV.Text, txtExperience.Text, txtHP.Text, txtMaxHP.Text, txtMP.Text, txtMaxMP.Text, txtPowor.Text, txtMagicPowor.Text, txtGuard.Text, txtMagicGuard.Text, txtInstantaneous.Text, txtTecnic.Text, txtReflexes.Text, txtCharm.Text, txtMovingRange.Text, txtRound.Text, txtMaxRound.Text, _
                                     "", "", "", "")
             ' Each add or update is written to the file at once, not batched.

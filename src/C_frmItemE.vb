@@ -118,7 +118,7 @@ Public Class C_frmItemE
          ' Arguments are positional and must follow the parameter order of AddOrUpdateRecord; the
          ' literal "", "9999", "" values fill slots this form does not edit. Line breaks in the
          ' note become "<BR>" so the note stays a single field in the record.
-         .AddOrUpdateRecord(txtID.Text, txtName.Text, "", Replace(txtNote.Text, vbCrLf, "<BR>"), lblImg.Text, lblSexID.Text, txtPrice.Text, "9999", lblJobID.Text, lblHealthID.Text, lblUnitID.Text, "", "", _
+         .AddOrUpdateRecord(txtID.Text, txtName.Text, "", Replace(Replace(txtNote.Text, vbCrLf, "<BR>"), vbLf, "<BR>"), lblImg.Text, lblSexID.Text, txtPrice.Text, "9999", lblJobID.Text, lblHealthID.Text, lblUnitID.Text, "", "", _
                             txtHP.Text, txtMaxHP.Text, txtMP.Text, txtMaxMP.Text, txtPowor.Text, txtMagicPowor.Text, txtGuard.Text, txtMagicGuard.Text, txtInstantaneous.Text, txtTecnic.Text, txtReflexes.Text, txtCharm.Text, txtMovingRange.Text, "", txtMaxRound.Text, txtMinRange.Text, txtMaxRange.Text, txtAriaOfWeapon.Text, lblSoundEfect.Text, lblIFF.Text, lblEquipmentPlaceID.Text, lblEquipmentBothHands.Text, lblAttributionMatterAttackID.Text, lblAttributionMatterGuardID.Text, lblAttributionMagicAttackID.Text, lblAttributionMagicGuardID.Text)
          ' Each save rewrites the whole master file.
          .HashToFile()

@@ -130,7 +130,7 @@ Public Class C_frmMagic
             Call .AddOrUpdateRecord(
             Me.txtID.Text,
             Me.txtName.Text,
-            Replace(Me.txtNote.Text, vbCrLf, "<BR>"),
+            Replace(Replace(Me.txtNote.Text, vbCrLf, "<BR>"), vbLf, "<BR>"),
             Me.txtPoworCorrectionValue.Text,
             Me.txtMagicPoworCorrectionValue.Text,
             Me.txtMPConsumption.Text,

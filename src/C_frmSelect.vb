@@ -69,9 +69,10 @@ Public Class C_frmSelect
         End If
         oScriptFile = ReadScriptFile(sPathFile, oScriptFile, 10009)
         ' A file holding only the EN line is shown as an empty list, so the EN marker never
-        ' appears as an editable row.
+        ' appears as an editable row. chkENOnly is checked so that closing writes the EN line again.
         If oScriptFile.LastIndex = 0 And Mid(oScriptFile.Line(0), 1, 2) = "EN" Then
             oScriptFile.LastIndex = -1
+            chkENOnly.Checked = True
         End If
         Call DrowList()
         Call DrowNext()
@@ -199,7 +200,7 @@ Public Class C_frmSelect
                 sLine += "" & vbTab
                 sLine += txtFontSize.Text & vbTab
                 sLine += lblConfNoteID.Text & vbTab
-                sLine += Replace(txtTxt.Text, vbCrLf, "<BR>") & vbTab
+                sLine += Replace(Replace(txtTxt.Text, vbCrLf, "<BR>"), vbLf, "<BR>") & vbTab
                 sLine += "" & vbTab
                 sLine += "" & vbTab
                 sLine += "" & vbTab
@@ -215,7 +216,7 @@ Public Class C_frmSelect
                 sLine += "" & vbTab
                 sLine += txtFontSize.Text & vbTab
                 sLine += "" & vbTab
-                sLine += Replace(txtTxt.Text, vbCrLf, "<BR>") & vbTab
+                sLine += Replace(Replace(txtTxt.Text, vbCrLf, "<BR>"), vbLf, "<BR>") & vbTab
                 sLine += lblNextForm.Text & vbTab
                 sLine += lblNextScriptFile.Text & vbTab
                 sLine += lblNextAnime.Text & vbTab

@@ -196,7 +196,7 @@ Public Class C_frmUnit
         Dim w_cls As clsUnit3 = clsUnitMaster
 
         '追加処理
-        w_cls.AddOrUpdateRecord(txtID.Text, txtName.Text, txtPosition.Text, Replace(txtNote.Text, vbCrLf, "<BR>"), lblImg.Text, _
+        w_cls.AddOrUpdateRecord(txtID.Text, txtName.Text, txtPosition.Text, Replace(Replace(txtNote.Text, vbCrLf, "<BR>"), vbLf, "<BR>"), lblImg.Text, _
                                 lblSexID.Text, "0", "0", _
                                 lblJobID.Text, "0", "", _
                                 txtLV.Text, txtExperience.Text, txtHP.Text, txtMaxHP.Text, txtMP.Text, txtMaxMP.Text, _

@@ -596,7 +596,9 @@ Public Class frmEquipment
             '2013-08-25 両手持ちが外れる件------------------------------------------------------- START
             If Trim(.EquipmentBothHands(.getIndexFromID(sItemID_ForAdd))) = "1" Then
                 ' Placing a two-handed item also empties the left-hand slot, so nothing is held
-                ' beside it.
+                ' beside it. The item held there goes back to stock, as subRemove does.
+                .AddAmount(clsUnitPlayres.getEquipmentLeft(indexUnit), -1)
+                clsItemEPlayres.AddAmount(clsUnitPlayres.getEquipmentLeft(indexUnit), 1)
                 clsUnitPlayres.setEquipmentLeft(indexUnit, "")
             End If
             '2013-08-25 両手持ちが外れる件------------------------------------------------------- END

@@ -61,13 +61,6 @@ Public Class frmSelect
         Buttons.oBtn(3) = Me.btn3
         Buttons.oBtn(4) = Me.btn4
 
-        'ボタンずらーと初期化
-        For Buttons.inx = 0 To 4
-            ' All buttons start hidden so that only those given by BU records appear.
-            Buttons.oBtn(Buttons.inx).Visible = False
-        Next Buttons.inx
-        Buttons.inx = 0
-
         'ボリューム
         subVolume(lblVolume)
     End Sub
@@ -84,6 +77,11 @@ Public Class frmSelect
             sScriptFileLIne(i) = ""
         Next i
 
+        'ボタンずらーと初期化
+        For Buttons.inx = 0 To 4
+            ' All buttons start hidden on each draw so that only those given by BU records appear.
+            Buttons.oBtn(Buttons.inx).Visible = False
+        Next Buttons.inx
         Buttons.inx = 0
         For oScriptFile.inx = 0 To oScriptFile.LastIndex
             sScriptFileLIne = Split(oScriptFile.Line(oScriptFile.inx), vbTab)
@@ -112,6 +110,7 @@ Public Class frmSelect
                         lblNote.Font = getFont(sScriptFileLIne(7))
                         'テキスト
                         lblNote.Text = Replace(sScriptFileLIne(9), "<BR>", vbCrLf)
+                        lblNote.Show()
                         'Base（ボタンの大きさに合わせている为画像は変わらないが、高さが変わると・・・）
                         SetBGI(lblNote, PATH_NOTE, sScriptFileLIne(1))
 
@@ -169,7 +168,7 @@ Public Class frmSelect
                     Buttons.NextAnime(Buttons.inx) = sScriptFileLIne(12)
 
                     ' Buttons are filled in file order, btn0 to btn4. Any slots left unfilled stay
-                    ' hidden from Load.
+                    ' hidden from the start of DrawForm.
                     Buttons.inx = Buttons.inx + 1
 
                 Case Else

@@ -39,6 +39,8 @@ Public Class frmTitle
 		PlaySE(clsTitleScript.Data("SoundEfectNewGame"))
 		datetimeStart = Now
 		frmSaveLoad.Hide()
+		' A new game starts from FileStartGame's tables, not from those of the last play.
+		PlayresToHash(PATH_FILE_START_GAME)
 		' This is set before the drama screen starts, so a new game always begins from the first
 		' script file.
 		sNextScriptFile = FIRST_SCRIPT_FILE

@@ -96,6 +96,24 @@ Public Class CampTests
     End Sub
 
     <Fact>
+    Public Sub ATwoHandedItemPutsTheLeftHandItemBackInStock()
+        Ui(Sub() Forms.frmCampe.btnUnit.PerformClick())
+        Ui(Sub() Pick(Forms.frmUnit.lv_UnitList, "U001"))
+        Ui(Sub() Forms.frmUnit.btnEquipmentLeft.PerformClick())
+        Ui(Sub() Pick(Forms.frmEquipment.lv_ItemList, "E004"))
+        Ui(Sub() Forms.frmEquipment.btnChange.PerformClick())
+        Assert.Equal("10", Ui(Function() clsUnitPlayres.Sum_Guard(Unit("U001"))))
+        Ui(Sub() Forms.frmEquipment.btnClose.PerformClick())
+        Ui(Sub() Forms.frmUnit.btnEquipmentRight.PerformClick())
+        Ui(Sub() Pick(Forms.frmEquipment.lv_ItemList, "E003"))
+        Ui(Sub() Forms.frmEquipment.btnChange.PerformClick())
+        Assert.Equal("", Ui(Function() clsUnitPlayres.EquipmentLeft(Unit("U001"))))
+        Assert.Equal("1", Ui(Function() CStr(clsItemEPlayres.Amount(clsItemEPlayres.getIndexFromID("E004")))))
+        Assert.Equal("0", Ui(Function() CStr(clsItemEquippedPlayres.Amount(clsItemEquippedPlayres.getIndexFromID("E004")))))
+        Assert.Equal("8", Ui(Function() clsUnitPlayres.Sum_Guard(Unit("U001"))))
+    End Sub
+
+    <Fact>
     Public Sub TheShopBuysAndSellsAndRefusesWithoutMoney()
         Ui(Sub() Forms.frmCampe.btnShopCBuy.PerformClick())
         Ui(Sub() Pick(Forms.frmShop.lv_ItemList, "C001"))

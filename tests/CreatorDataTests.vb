@@ -146,7 +146,7 @@ Public Class CreatorDataTests
                With Forms.C_frmItemC
                    .txtID.Text = "C003"
                    .txtName.Text = "毒消し"
-                   .txtNote.Text = "毒を" & vbCrLf & "治す"
+                   .txtNote.Text = "毒を" & vbLf & "治す"
                    .txtPrice.Text = "30"
                    .btnJob.PerformClick()
                    PickFromList("2")
@@ -166,8 +166,8 @@ Public Class CreatorDataTests
                Forms.C_frmItemC.Close()
                Forms.C_frmMenu.btnFrmItemE.PerformClick()
                With Forms.C_frmItemE
-                   .txtID.Text = "E004"
-                   .txtName.Text = "木の盾"
+                   .txtID.Text = "E005"
+                   .txtName.Text = "鉄の盾"
                    .txtPowor.Text = "0"
                    .txtAriaOfWeapon.Text = "0"
                    .btnEquipmentPlace.PerformClick()
@@ -175,9 +175,9 @@ Public Class CreatorDataTests
                    .btnAdd.PerformClick()
                End With
            End Sub)
-        Dim e = Record("MasterFile/ItemEquipmentMaster.txt", "E004")
+        Dim e = Record("MasterFile/ItemEquipmentMaster.txt", "E005")
         Assert.Equal(39, e.Length)
-        Assert.Equal({"木の盾", "2"}, {e(1), e(33)})
+        Assert.Equal({"鉄の盾", "2"}, {e(1), e(33)})
 
         Ui(Sub()
                Forms.C_frmItemE.Close()

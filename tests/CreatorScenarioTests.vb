@@ -177,6 +177,31 @@ Public Class CreatorScenarioTests
     End Sub
 
     <Fact>
+    Public Sub AnENOnlySelectPartStaysSoWhenReopenedAndClosed()
+        Dim en = String.Join(vbTab, {"EN", "", "", "", "", "", "", "", "", "", "CA", "Scenario01_0001_01_CampeScript.txt", ""})
+        IO.File.WriteAllLines(IO.Path.Combine(GameData, "ScriptSelect/Scenario01_0001_02_SelectScript.txt"), {en})
+        OpenPart("SE02")
+        Assert.True(Ui(Function() Forms.C_frmSelect.chkENOnly.Checked))
+        Ui(Sub() Forms.C_frmSelect.Close())
+        Dim lines = Fields("ScriptSelect/Scenario01_0001_02_SelectScript.txt")
+        Assert.Single(lines)
+        Assert.Equal("EN", lines(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub TheCampEditorClearsTheSortieUnits()
+        OpenPart("CA01")
+        Ui(Sub()
+               Pick(Forms.C_frmCampe.lv_List, 10)
+               Forms.C_frmCampe.btnClearUnitAbleToSally.PerformClick()
+               Forms.C_frmCampe.btnClearUnitCompulsorySally.PerformClick()
+               Forms.C_frmCampe.btnUpd.PerformClick()
+           End Sub)
+        Dim row = Fields("ScriptCampe/Scenario01_0001_01_CampeScript.txt")(10)
+        Assert.Equal({"Campe_CH", "", "1", ""}, {row(0), row(4), row(5), row(6)})
+    End Sub
+
+    <Fact>
     Public Sub TheCampEditorStartsFromTheDefaultRowsAndWritesAnUpdatedRow()
         Ui(Sub() IO.File.Delete(IO.Path.Combine(GameData, "ScriptCampe/Scenario01_0001_01_CampeScript.txt")))
         OpenPart("CA01")
@@ -216,7 +241,8 @@ Public Class CreatorScenarioTests
                With Forms.C_frmDrama
                    .kbnVO.Checked = True
                    .txtName.Text = "作者"
-                   .txtTxt.Text = "書き足したせりふ"
+                   ' Mono's TextBox gives a typed line break as a bare line feed.
+                   .txtTxt.Text = "書き足した" & vbLf & "せりふ"
                    .btnAddLast.PerformClick()
                    .btnClose.PerformClick()
                End With
@@ -229,7 +255,7 @@ Public Class CreatorScenarioTests
         For i As Integer = 1 To 5
             Ui(Sub() Forms.frmDrama.DrawForm2())
         Next
-        Assert.Equal("書き足したせりふ", Ui(Function() Forms.frmDrama.lblVoice.Text))
+        Assert.Equal("書き足した" & vbNewLine & "せりふ", Ui(Function() Forms.frmDrama.lblVoice.Text))
         Ui(Sub() Forms.frmDrama.DrawForm2())
         Assert.True(Ui(Function() Forms.frmSelect.WindowState = FormWindowState.Maximized))
         Assert.Equal("話を聞く", Ui(Function() Forms.frmSelect.btn0.Text))

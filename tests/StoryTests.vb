@@ -52,6 +52,23 @@ Public Class StoryTests
     End Sub
 
     <Fact>
+    Public Sub ALaterSelectScreenShowsOnlyItsOwnButtonsAndNote()
+        ' The sample's first button leads to a screen with a blank note and one button, and that to one with a note.
+        Dim folder = IO.Path.Combine(GameData, "ScriptSelect")
+        Dim first = IO.Path.Combine(folder, "Scenario01_0001_01_SelectScript.txt")
+        IO.File.WriteAllText(first, IO.File.ReadAllText(first).Replace("DO" & vbTab & "Scenario01_0001_02_DramaScript.txt", "SE" & vbTab & "Scenario01_0001_02_SelectScript.txt"))
+        Dim bu = Function(text As String, script As String) String.Join(vbTab, {"BU", "", "", "", "", "", "", "", "", text, "SE", script, ""})
+        IO.File.WriteAllLines(IO.Path.Combine(folder, "Scenario01_0001_02_SelectScript.txt"), {"NO" & New String(ControlChars.Tab, 12), bu("次へ", "Scenario01_0001_03_SelectScript.txt")})
+        IO.File.WriteAllLines(IO.Path.Combine(folder, "Scenario01_0001_03_SelectScript.txt"), {String.Join(vbTab, {"NO", "", "", "", "", "", "", "", "1", "着いた", "", "", ""}), bu("戻る", "Scenario01_0001_02_SelectScript.txt")})
+        ClickThroughFirstDrama()
+        Ui(Sub() Forms.frmSelect.btn0.PerformClick())
+        Assert.Equal({True, False, False, False}, Ui(Function() {Forms.frmSelect.btn0.Visible, Forms.frmSelect.btn1.Visible, Forms.frmSelect.btn2.Visible, Forms.frmSelect.lblNote.Visible}))
+        Ui(Sub() Forms.frmSelect.btn0.PerformClick())
+        Assert.Equal("戻る", Ui(Function() Forms.frmSelect.btn0.Text))
+        Assert.True(Ui(Function() Forms.frmSelect.lblNote.Visible AndAlso Forms.frmSelect.lblNote.Text = "着いた"))
+    End Sub
+
+    <Fact>
     Public Sub ASelectButtonOpensTheDramaPartItNames()
         ClickThroughFirstDrama()
         Ui(Sub() Forms.frmSelect.btn0.PerformClick())
@@ -96,14 +113,18 @@ Public Class StoryTests
     End Sub
 
     <Fact>
-    Public Sub AnENLineWithNoTargetEndsTheGameAndNewGameStartsAgain()
+    Public Sub AnENLineWithNoTargetEndsTheGameAndNewGameStartsAgainFromTheStartTables()
         ClickThroughFirstDrama()
         Ui(Sub() Forms.frmSelect.btn0.PerformClick())
         Ui(Sub() Forms.frmDrama.DrawForm2())
         Ui(Sub() Forms.frmDrama.DrawForm2())
         Assert.True(Ui(Function() Shown(Forms.frmTitle) AndAlso Not Shown(Forms.frmDrama)))
+        Assert.Equal(600L, Ui(Function() clsMoneyPlayres.Money))
         Ui(Sub() Forms.frmTitle.btnNewGame.PerformClick())
         Assert.True(Ui(Function() Shown(Forms.frmDrama)))
         Assert.Equal("Scenario01_0001_01_DramaScript.txt", Ui(Function() modCom.sNextScriptFile))
+        ' The money and the unit that the last play's drama gave are gone.
+        Assert.Equal(500L, Ui(Function() clsMoneyPlayres.Money))
+        Assert.True(Ui(Function() clsUnitPlayres.getIndexFromID("U002") < 0))
     End Sub
 End Class
