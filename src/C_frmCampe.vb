@@ -204,6 +204,8 @@ Public Class C_frmCampe
         Dim tmpArr() As String
 
 
+        If lv_List.FocusedItem Is Nothing Then Exit Sub
+
         select_index = CInt(lv_List.FocusedItem.Text)
 
         tmpArr = Split(oScriptFile.Line(select_index), vbTab)
@@ -231,6 +233,9 @@ Public Class C_frmCampe
         ' This replaces the line in memory and then rewrites the file. Redrawing the list
         ' afterwards removes the selection.
         oScriptFile.Line(CInt(lblLineNo.Text)) = MakeLine()
+
+        ' MakeLine leaves the panels at its defaults, so set them again for the current kind.
+        lblKbn_TextChanged(lblKbn, EventArgs.Empty)
 
         WriteScriptFile(sPathFile, oScriptFile)
 
