@@ -373,6 +373,8 @@ Partial Public Class C_frmDrama
         Call WriteScriptFile2(sPathFile, oScriptFile, txtInsLine.Text, MakeLine())
         oScriptFile = ReadScriptFile(sPathFile, oScriptFile, 10009)
         Call DrowList()
+        lblUpdLine.Text = ""
+        lblDelLine.Text = ""
     End Sub
 #End Region
 
@@ -405,6 +407,9 @@ Partial Public Class C_frmDrama
         Dim row As Integer
         Dim sAryLine() As String ' LineValue
 
+        If lv_List.FocusedItem Is Nothing Then
+            Exit Sub
+        End If
         ' The selected line must have all 52 fields for the reads below.
         row = lv_List.FocusedItem.Text
         sAryLine = VB.Split(oScriptFile.Line(row), ControlChars.Tab)
