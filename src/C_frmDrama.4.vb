@@ -237,7 +237,7 @@ Partial Public Class C_frmDrama
             chkGoOther.Checked = False
             PanelGoOther.Enabled = False
         Else
-            PanelGoOther.Enabled = True
+            PanelGoOther.Enabled = chkGoOther.Checked
         End If
     End Sub
 
