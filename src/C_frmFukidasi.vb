@@ -160,7 +160,7 @@ Public Class C_frmFukidasi
         With clsMasterConfVoice
             'キーでの検索はEntityItemを更新
 
-            .ConfVoiceID.Item(key) = Me.txtID.Text
+            .ConfVoiceID.Item(key) = key
             .ImgFukidasi.Item(key) = Me.lblImgFukidasi.Text
             .ImgName.Item(key) = Me.lblImgName.Text
             .ImgForwardFukidasi.Item(key) = Me.lblImgForwardFukidasi.Text
@@ -307,6 +307,7 @@ Public Class C_frmFukidasi
     End Sub
 
     Private Sub lv_List_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lv_List.SelectedIndexChanged
+        If Me.lv_List.FocusedItem Is Nothing Then Exit Sub
         Dim key As String = Me.lv_List.FocusedItem.Text
 
 
