@@ -196,11 +196,15 @@ Public Class C_frmItemC
             '性別名称を表示
             lblSexData.Text = clsMasterSex.Data(.Sex(idx))
 
-            ' Only the sex and job names are looked up here. The health and unit name labels keep
-            ' their previous text.
+            ' The job, health and unit names are looked up from their masters as well.
             lblJobID.Text = .Job(idx)
             lblHealthID.Text = .Health(idx)
             lblUnitID.Text = .UnitID(idx)
+            lblHealthData.Text = clsMasterStatusAbnormality.Data(.Health(idx))
+            lblUnitName.Text = ""
+            If 0 <= clsUnitMaster.getIndexFromID(.UnitID(idx)) Then
+                lblUnitName.Text = clsUnitMaster.Name(clsUnitMaster.getIndexFromID(.UnitID(idx)))
+            End If
 
             '兵種名称を表示
             lblJobData.Text = clsMasterJob.Data(.Job(idx))
