@@ -182,12 +182,17 @@ Public Class C_frmItemE
          lblImg.Text = .Img(index)
          lblSexID.Text = .Sex(index)
          txtPrice.Text = .Price(index)
-         ' Sex, job, equipment place and the four attribute IDs are turned into display text
-         ' through their own masters.
+         ' Sex, job, health, unit, equipment place and the four attribute IDs are turned into
+         ' display text through their own masters.
          lblSexData.Text = clsMasterSex.Data(.Sex(index))
          lblJobID.Text = .Job(index)
          lblHealthID.Text = .Health(index)
+         lblHealthData.Text = clsMasterStatusAbnormality.Data(.Health(index))
          lblUnitID.Text = .UnitID(index)
+         lblUnitName.Text = ""
+         If 0 <= clsUnitMaster.getIndexFromID(.UnitID(index)) Then
+            lblUnitName.Text = clsUnitMaster.Name(clsUnitMaster.getIndexFromID(.UnitID(index)))
+         End If
          lblJobData.Text = clsMasterJob.Data(.Job(index))
 
          txtHP.Text = .HP(index)
