@@ -211,9 +211,9 @@ Public Class C_frmMagic
     Private Sub lv_List_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lv_List.SelectedIndexChanged
         Dim Index As Integer
 
-        ' This reads as (Count > 0) = False, so it leaves only when the list has no rows. That
-        ' happens, for example, while DrowList clears and refills it.
-        If Me.lv_List.Items.Count > 0 = False Then Exit Sub
+        ' This reads as (Count > 0) = False, so it leaves when the list has no rows or no focused
+        ' row. That happens, for example, while DrowList clears and refills it.
+        If Me.lv_List.Items.Count > 0 = False OrElse Me.lv_List.FocusedItem Is Nothing Then Exit Sub
 
         With clsM
             ' The row's Text is the record ID. The master index is looked up from that ID because
