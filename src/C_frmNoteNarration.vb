@@ -178,7 +178,7 @@ Public Class C_frmNoteNarration
         With clsC
             ' Entries are keyed by the trimmed ID. Saving with an ID that already exists writes
             ' over that entry, so the one button both updates and registers.
-            .ID(id) = txtID.Text
+            .ID(id) = id
             .Img(id) = lblImg.Text
             .ImgForward(id) = lblImgForward.Text
             .LocationX(id) = lblLocationX.Text
