@@ -98,6 +98,7 @@ Public Class C_frmSaveLoad
     Private Sub lv_List_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lv_List.SelectedIndexChanged
         ' This turns the index text written by DrowList back into an Integer to look up the script
         ' line.
+        If lv_List.FocusedItem Is Nothing Then Exit Sub
         Dim lineno As Integer = lv_List.FocusedItem.Text
         Dim sLine_Ary() As String = Split(oScriptFile.Line(lineno), vbTab, , CompareMethod.Binary)
 
@@ -113,6 +114,9 @@ Public Class C_frmSaveLoad
         '効果音
         lblSE.Text = sLine_Ary(3)
 
+        'BGM
+        lblBGM.Text = sLine_Ary(4)
+
         'txt
         txtTxt.Text = sLine_Ary(9)
 
@@ -124,6 +128,7 @@ Public Class C_frmSaveLoad
         ' This is the index set by the last list selection. The selected script line is replaced
         ' in memory, then the whole file is rewritten.
         lineno = lblLineNo.Text
+        If lineno = "" Then Exit Sub
 
         '更新
         oScriptFile.Line(lineno) = MakeLine()
@@ -138,11 +143,12 @@ Public Class C_frmSaveLoad
 
     ''' <summary>
     ''' Builds one script line of eleven tab-separated fields in fixed order: 0 kind, 1 image, 2
-    ''' foreground, 3 sound effect, 4 BGM, 5 to 8 region corners, 9 text, 10 next page. Fields 2, 4
-    ''' to 8 and 10 are always written empty, so any value they held in the file is lost on update.
+    ''' foreground, 3 sound effect, 4 BGM, 5 to 8 region corners, 9 text, 10 next page. Fields 2, 5
+    ''' to 8 and 10 are kept from the stored line.
     ''' </summary>
     Private Function MakeLine() As String
         Dim result As String = ""
+        Dim sOld() As String = Split(oScriptFile.Line(lblLineNo.Text), vbTab, , CompareMethod.Binary)
 
         '区分
         result += lblKbn.Text & vbTab
@@ -151,34 +157,34 @@ Public Class C_frmSaveLoad
         result += lblBGI.Text & vbTab
 
         '前景画像
-        result += "" & vbTab
+        result += sOld(2) & vbTab
 
         '効果音
         result += lblSE.Text & vbTab
 
         'BGM
-        result += "" & vbTab
+        result += lblBGM.Text & vbTab
 
         '領域左上赤
-        result += "" & vbTab
+        result += sOld(5) & vbTab
 
         '領域左上青
-        result += "" & vbTab
+        result += sOld(6) & vbTab
 
         '領域左上緑
-        result += "" & vbTab
+        result += sOld(7) & vbTab
 
         '領域左上黄
-        result += "" & vbTab
+        result += sOld(8) & vbTab
 
         '文字列
         result += txtTxt.Text
-        ' This tab keeps the empty next-page field, so every line splits into exactly eleven
+        ' This tab keeps the next-page field, so every line splits into exactly eleven
         ' parts.
         result += vbTab
 
         '次ページ
-        result += ""
+        result += If(sOld.Length > 10, sOld(10), "")
 
 
         Return result
