@@ -26,7 +26,7 @@ static struct device *find(const char *alias, int create)
     return NULL;
 }
 
-long mciSendStringA(const char *command, char *ret, long retLength, long callback)
+unsigned int mciSendStringA(const char *command, char *ret, unsigned int retLength, void *callback)
 {
     char verb[32] = "", alias[128] = "";
     const char *p;
