@@ -33,7 +33,7 @@ Public Class Lib_frmBGM
         If Trim(sPath) = "" Then Exit Sub
 
         'BGMのディレクトリ+音声ファイル名が不一致なら（再生中でなければ）再生開始
-        If Trim(PATH_BGM) & sPath <> PathPlayingFile Then
+        If Trim(PATH_BGM) & Trim(sPath) <> PathPlayingFile Then
             ' The full path is kept so the timer can restart the same file, and a repeat call for
             ' that file does nothing.
             clsBGM.Play(Trim(PATH_BGM) & Trim(sPath))
