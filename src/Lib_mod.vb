@@ -85,13 +85,13 @@ Module Lib_mod
         Minutes = toNum(A1(1)) + toNum(A2(1))
         Second = toNum(A1(2)) + toNum(A2(2))
 
-        If Second > 60 Then
+        If Second >= 60 Then
             Minutes = Minutes + 1
             Second = Second - 60
         End If
 
 
-        If Minutes > 60 Then
+        If Minutes >= 60 Then
             Hour = Hour + 1
             Minutes = Minutes - 60
         End If
