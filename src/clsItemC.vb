@@ -39,57 +39,60 @@ Public Class clsItemC
         ff = FreeFile()
         ' A missing file throws here.
         FileOpen(ff, FilePath, OpenMode.Input)
-        Do Until (EOF(ff))
+        Try
+            Do Until (EOF(ff))
 
-            lLine = LineInput(ff)
-            ' Each line needs at least 32 tab-separated fields (0 to 31). Fewer throws
-            ' IndexOutOfRangeException, and extra fields are ignored.
-            w = Split(lLine, vbTab)
-            ' A duplicate ID makes Hashtable.Add throw ArgumentException. More than 10000 lines
-            ' overruns the arrays.
-            ID_Index.Add(w(0), n)
+                lLine = LineInput(ff)
+                ' Each line needs at least 32 tab-separated fields (0 to 31). Fewer throws
+                ' IndexOutOfRangeException, and extra fields are ignored.
+                w = Split(lLine, vbTab)
+                ' A duplicate ID makes Hashtable.Add throw ArgumentException. More than 10000 lines
+                ' overruns the arrays.
+                ID_Index.Add(w(0), n)
 
-            Lines(n) = lLine
+                Lines(n) = lLine
 
-            ID(n) = w(0)
-            Name(n) = w(1)
-            Position(n) = w(2)
-            Note(n) = w(3)
-            Img(n) = w(4)
-            Sex(n) = w(5)
-            Price(n) = w(6)
-            Amount(n) = w(7)
-            Job(n) = w(8)
-            Health(n) = w(9)
+                ID(n) = w(0)
+                Name(n) = w(1)
+                Position(n) = w(2)
+                Note(n) = w(3)
+                Img(n) = w(4)
+                Sex(n) = w(5)
+                Price(n) = w(6)
+                Amount(n) = w(7)
+                Job(n) = w(8)
+                Health(n) = w(9)
 
-            UnitID(n) = w(10)
-            LV(n) = w(11)
-            Experience(n) = w(12)
-            HP(n) = w(13)
-            MaxHP(n) = w(14)
-            MP(n) = w(15)
-            MaxMP(n) = w(16)
-            Powor(n) = w(17)
-            MagicPowor(n) = w(18)
-            Guard(n) = w(19)
-            MagicGuard(n) = w(20)
-            Instantaneous(n) = w(21)
-            Tecnic(n) = w(22)
-            Reflexes(n) = w(23)
-            Charm(n) = w(24)
-            MovingRange(n) = w(25)
-            Round(n) = w(26)
-            MaxRound(n) = w(27)
+                UnitID(n) = w(10)
+                LV(n) = w(11)
+                Experience(n) = w(12)
+                HP(n) = w(13)
+                MaxHP(n) = w(14)
+                MP(n) = w(15)
+                MaxMP(n) = w(16)
+                Powor(n) = w(17)
+                MagicPowor(n) = w(18)
+                Guard(n) = w(19)
+                MagicGuard(n) = w(20)
+                Instantaneous(n) = w(21)
+                Tecnic(n) = w(22)
+                Reflexes(n) = w(23)
+                Charm(n) = w(24)
+                MovingRange(n) = w(25)
+                Round(n) = w(26)
+                MaxRound(n) = w(27)
 
-            MinRange(n) = w(28)
-            MaxRange(n) = w(29)
-            AriaOfWeapon(n) = w(30)
-            SoundEfect(n) = w(31)
+                MinRange(n) = w(28)
+                MaxRange(n) = w(29)
+                AriaOfWeapon(n) = w(30)
+                SoundEfect(n) = w(31)
 
-            LastIndex = n
-            n = n + 1
-        Loop
-        FileClose(ff)
+                LastIndex = n
+                n = n + 1
+            Loop
+        Finally
+            FileClose(ff)
+        End Try
 
         ' After loading, the arrays are cut to the record count, so each later add grows them by
         ' one. An empty file leaves LastIndex at -1 and the 10000 slots in place.
