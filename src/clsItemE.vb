@@ -62,63 +62,66 @@ Public Class clsItemE
         TmpIndex = 0
         FN = FreeFile()
         FileOpen(FN, FilePath, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
-        Do Until EOF(FN)
-            InputBuf = LineInput(FN)
-            ' Every line must split into at least 39 tab-separated columns (0 to 38), or reading a
-            ' missing column throws. Extra columns are not mapped to any field, though the whole
-            ' line is still kept in Lines.
-            TmpCols = Split(InputBuf, vbTab)
-            TmpID = TmpCols(0)
-            ' Hashtable.Add throws on a repeated key, so a duplicate ID in the file stops the load
-            ' at that line.
-            ID_Index.Add(TmpID, TmpIndex)
+        Try
+            Do Until EOF(FN)
+                InputBuf = LineInput(FN)
+                ' Every line must split into at least 39 tab-separated columns (0 to 38), or reading a
+                ' missing column throws. Extra columns are not mapped to any field, though the whole
+                ' line is still kept in Lines.
+                TmpCols = Split(InputBuf, vbTab)
+                TmpID = TmpCols(0)
+                ' Hashtable.Add throws on a repeated key, so a duplicate ID in the file stops the load
+                ' at that line.
+                ID_Index.Add(TmpID, TmpIndex)
 
-            Lines(TmpIndex) = InputBuf
-            ID(TmpIndex) = TmpCols(0)
-            Name(TmpIndex) = TmpCols(1)
-            Position(TmpIndex) = TmpCols(2)
-            Note(TmpIndex) = TmpCols(3)
-            Img(TmpIndex) = TmpCols(4)
-            Sex(TmpIndex) = TmpCols(5)
-            Price(TmpIndex) = TmpCols(6)
-            Amount(TmpIndex) = TmpCols(7)
-            Job(TmpIndex) = TmpCols(8)
-            Health(TmpIndex) = TmpCols(9)
-            UnitID(TmpIndex) = TmpCols(10)
-            LV(TmpIndex) = TmpCols(11)
-            Experience(TmpIndex) = TmpCols(12)
-            HP(TmpIndex) = TmpCols(13)
-            MaxHP(TmpIndex) = TmpCols(14)
-            MP(TmpIndex) = TmpCols(15)
-            MaxMP(TmpIndex) = TmpCols(16)
-            Powor(TmpIndex) = TmpCols(17)
-            MagicPowor(TmpIndex) = TmpCols(18)
-            Guard(TmpIndex) = TmpCols(19)
-            MagicGuard(TmpIndex) = TmpCols(20)
-            Instantaneous(TmpIndex) = TmpCols(21)
-            Tecnic(TmpIndex) = TmpCols(22)
-            Reflexes(TmpIndex) = TmpCols(23)
-            Charm(TmpIndex) = TmpCols(24)
-            MovingRange(TmpIndex) = TmpCols(25)
-            Round(TmpIndex) = TmpCols(26)
-            MaxRound(TmpIndex) = TmpCols(27)
-            MinRange(TmpIndex) = TmpCols(28)
-            MaxRange(TmpIndex) = TmpCols(29)
-            AriaOfWeapon(TmpIndex) = TmpCols(30)
-            SoundEfect(TmpIndex) = TmpCols(31)
-            IFF(TmpIndex) = TmpCols(32)
-            EquipmentPlace(TmpIndex) = TmpCols(33)
-            EquipmentBothHands(TmpIndex) = TmpCols(34)
+                Lines(TmpIndex) = InputBuf
+                ID(TmpIndex) = TmpCols(0)
+                Name(TmpIndex) = TmpCols(1)
+                Position(TmpIndex) = TmpCols(2)
+                Note(TmpIndex) = TmpCols(3)
+                Img(TmpIndex) = TmpCols(4)
+                Sex(TmpIndex) = TmpCols(5)
+                Price(TmpIndex) = TmpCols(6)
+                Amount(TmpIndex) = TmpCols(7)
+                Job(TmpIndex) = TmpCols(8)
+                Health(TmpIndex) = TmpCols(9)
+                UnitID(TmpIndex) = TmpCols(10)
+                LV(TmpIndex) = TmpCols(11)
+                Experience(TmpIndex) = TmpCols(12)
+                HP(TmpIndex) = TmpCols(13)
+                MaxHP(TmpIndex) = TmpCols(14)
+                MP(TmpIndex) = TmpCols(15)
+                MaxMP(TmpIndex) = TmpCols(16)
+                Powor(TmpIndex) = TmpCols(17)
+                MagicPowor(TmpIndex) = TmpCols(18)
+                Guard(TmpIndex) = TmpCols(19)
+                MagicGuard(TmpIndex) = TmpCols(20)
+                Instantaneous(TmpIndex) = TmpCols(21)
+                Tecnic(TmpIndex) = TmpCols(22)
+                Reflexes(TmpIndex) = TmpCols(23)
+                Charm(TmpIndex) = TmpCols(24)
+                MovingRange(TmpIndex) = TmpCols(25)
+                Round(TmpIndex) = TmpCols(26)
+                MaxRound(TmpIndex) = TmpCols(27)
+                MinRange(TmpIndex) = TmpCols(28)
+                MaxRange(TmpIndex) = TmpCols(29)
+                AriaOfWeapon(TmpIndex) = TmpCols(30)
+                SoundEfect(TmpIndex) = TmpCols(31)
+                IFF(TmpIndex) = TmpCols(32)
+                EquipmentPlace(TmpIndex) = TmpCols(33)
+                EquipmentBothHands(TmpIndex) = TmpCols(34)
 
-            AttributionMatterAttack(TmpIndex) = TmpCols(35)
-            AttributionMatterGuard(TmpIndex) = TmpCols(36)
-            AttributionMagicAttack(TmpIndex) = TmpCols(37)
-            AttributionMagicGuard(TmpIndex) = TmpCols(38)
+                AttributionMatterAttack(TmpIndex) = TmpCols(35)
+                AttributionMatterGuard(TmpIndex) = TmpCols(36)
+                AttributionMagicAttack(TmpIndex) = TmpCols(37)
+                AttributionMagicGuard(TmpIndex) = TmpCols(38)
 
-            LastIndex = TmpIndex
-            TmpIndex = TmpIndex + 1
-        Loop
-        FileClose(FN)
+                LastIndex = TmpIndex
+                TmpIndex = TmpIndex + 1
+            Loop
+        Finally
+            FileClose(FN)
+        End Try
 
         ' Shrink every array to exactly LastIndex + 1 slots so that adding a record can grow them
         ' by one. For example, a 3-line file gives LastIndex 2 and arrays of length 3. An empty
