@@ -114,59 +114,62 @@ Public Class clsMagic2
         Dim LNo As Integer = 0
         FNo = FreeFile()
         FileOpen(FNo, FilePath, OpenMode.Input)
-        While EOF(FNo) = False
-            TempStr = LineInput(FNo)
-            ' Each row needs at least 33 tab-separated fields (s(0) to s(32)). Fewer, including a
-            ' blank line, throws IndexOutOfRangeException; extra fields are ignored.
-            s = Split(TempStr, vbTab)
+        Try
+            While EOF(FNo) = False
+                TempStr = LineInput(FNo)
+                ' Each row needs at least 33 tab-separated fields (s(0) to s(32)). Fewer, including a
+                ' blank line, throws IndexOutOfRangeException; extra fields are ignored.
+                s = Split(TempStr, vbTab)
 
-            Dim sKey As String = s(0)
-            ' Hashtable.Add throws ArgumentException on a duplicate ID, so IDs must be unique in
-            ' the file. The key is stored untrimmed while getIndexFromID trims, so IDs need no
-            ' surrounding spaces to be found.
-            ID_Index.Add(sKey, LNo)
+                Dim sKey As String = s(0)
+                ' Hashtable.Add throws ArgumentException on a duplicate ID, so IDs must be unique in
+                ' the file. The key is stored untrimmed while getIndexFromID trims, so IDs need no
+                ' surrounding spaces to be found.
+                ID_Index.Add(sKey, LNo)
 
-            Lines(LNo) = TempStr
-            ' This column order must match the write order in _HashToFile, or a save and reload
-            ' shifts values between fields.
-            ID(LNo) = s(0)
-            Name(LNo) = s(1)
-            Note(LNo) = s(2)
-            PoworCorrectionValue(LNo) = s(3)
-            MagicPoworCorrectionValue(LNo) = s(4)
-            MPConsumption(LNo) = s(5)
-            Job(LNo) = s(6)
-            LV(LNo) = s(7)
-            Sex(LNo) = s(8)
-            AbleToUse(LNo) = s(9)
-            UnitID(LNo) = s(10)
-            Price(LNo) = s(11)
-            SoundEfect(LNo) = s(12)
-            Anime(LNo) = s(13)
-            MinRange(LNo) = s(14)
-            MaxRange(LNo) = s(15)
-            AriaOfWeapon(LNo) = s(16)
-            IFF(LNo) = s(17)
-            Health(LNo) = s(18)
-            HP(LNo) = s(19)
-            Powor(LNo) = s(20)
-            MagicPowor(LNo) = s(21)
-            Guard(LNo) = s(22)
-            MagicGuard(LNo) = s(23)
-            Instantaneous(LNo) = s(24)
-            Tecnic(LNo) = s(25)
-            Reflexes(LNo) = s(26)
-            Charm(LNo) = s(27)
-            MovingRange(LNo) = s(28)
-            AttributionMatterAttack(LNo) = s(29)
-            AttributionMatterGuard(LNo) = s(30)
-            AttributionMagicAttack(LNo) = s(31)
-            AttributionMagicGuard(LNo) = s(32)
+                Lines(LNo) = TempStr
+                ' This column order must match the write order in _HashToFile, or a save and reload
+                ' shifts values between fields.
+                ID(LNo) = s(0)
+                Name(LNo) = s(1)
+                Note(LNo) = s(2)
+                PoworCorrectionValue(LNo) = s(3)
+                MagicPoworCorrectionValue(LNo) = s(4)
+                MPConsumption(LNo) = s(5)
+                Job(LNo) = s(6)
+                LV(LNo) = s(7)
+                Sex(LNo) = s(8)
+                AbleToUse(LNo) = s(9)
+                UnitID(LNo) = s(10)
+                Price(LNo) = s(11)
+                SoundEfect(LNo) = s(12)
+                Anime(LNo) = s(13)
+                MinRange(LNo) = s(14)
+                MaxRange(LNo) = s(15)
+                AriaOfWeapon(LNo) = s(16)
+                IFF(LNo) = s(17)
+                Health(LNo) = s(18)
+                HP(LNo) = s(19)
+                Powor(LNo) = s(20)
+                MagicPowor(LNo) = s(21)
+                Guard(LNo) = s(22)
+                MagicGuard(LNo) = s(23)
+                Instantaneous(LNo) = s(24)
+                Tecnic(LNo) = s(25)
+                Reflexes(LNo) = s(26)
+                Charm(LNo) = s(27)
+                MovingRange(LNo) = s(28)
+                AttributionMatterAttack(LNo) = s(29)
+                AttributionMatterGuard(LNo) = s(30)
+                AttributionMagicAttack(LNo) = s(31)
+                AttributionMagicGuard(LNo) = s(32)
 
-            LastIndex = LNo
-            LNo = LNo + 1
-        End While
-        FileClose(FNo)
+                LastIndex = LNo
+                LNo = LNo + 1
+            End While
+        Finally
+            FileClose(FNo)
+        End Try
 
         ' Shrinks the arrays so their length is LastIndex + 1, which AddOrUpdateRecord relies on
         ' to grow by one. Example: 3 rows give LastIndex 2 and arrays of length 3. For an empty
@@ -354,8 +357,8 @@ Public Class clsMagic2
             ReDim Preserve AttributionMagicAttack(LastIndex)
             ReDim Preserve AttributionMagicGuard(LastIndex)
 
-            ' The new key is pID as passed, untrimmed.
-            ID_Index.Add(pID, LastIndex)
+            ' The new key is pID trimmed, matching the lookup in getIndexFromID.
+            ID_Index.Add(Trim(pID), LastIndex)
 
             idx = LastIndex
         Else
