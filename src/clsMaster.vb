@@ -10,11 +10,14 @@ Public Class clsMaster
         Dim sLine() As String
 
         FileOpen(1, sFilePath, OpenMode.Input)
-        While EOF(1) = False
-            sLine = Split(LineInput(1), vbTab)
-            Data.Add(Trim(sLine(0)), Trim(sLine(1)))
-        End While
-        FileClose(1)
+        Try
+            While EOF(1) = False
+                sLine = Split(LineInput(1), vbTab)
+                Data.Add(Trim(sLine(0)), Trim(sLine(1)))
+            End While
+        Finally
+            FileClose(1)
+        End Try
 
         FilePath = sFilePath
     End Sub
