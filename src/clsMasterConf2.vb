@@ -25,27 +25,30 @@ Public Class clsMasterConf2
 
 
         FileOpen(1, sFilePath, OpenMode.Input)
+        Try
 
 
-        Dim sL() As String
-        Dim tmp As String
-        While EOF(1) = False
-            tmp = LineInput(1)
-            ' A line needs at least seven tab-separated fields, or the index throws. A repeated
-            ' first field makes Add throw.
-            sL = Split(tmp, vbTab)
-            ID.Add(sL(0), sL(0))
-            Img.Add(sL(0), sL(1))
-            ImgForward.Add(sL(0), sL(2))
+            Dim sL() As String
+            Dim tmp As String
+            While EOF(1) = False
+                tmp = LineInput(1)
+                ' A line needs at least seven tab-separated fields, or the index throws. A repeated
+                ' first field makes Add throw.
+                sL = Split(tmp, vbTab)
+                ID.Add(sL(0), sL(0))
+                Img.Add(sL(0), sL(1))
+                ImgForward.Add(sL(0), sL(2))
 
-            LocationX.Add(sL(0), sL(3))
-            LocationY.Add(sL(0), sL(4))
-            Width.Add(sL(0), sL(5))
-            Height.Add(sL(0), sL(6))
+                LocationX.Add(sL(0), sL(3))
+                LocationY.Add(sL(0), sL(4))
+                Width.Add(sL(0), sL(5))
+                Height.Add(sL(0), sL(6))
 
-        End While
+            End While
 
-        FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
     End Sub
 
     Public Sub addRecord(ByRef pID As String, ByRef pImg As String, _
