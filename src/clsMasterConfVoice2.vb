@@ -37,32 +37,35 @@ Public Class clsMasterConfVoice2
 
 
         FileOpen(1, sFilePath, OpenMode.Input)
+        Try
 
 
-        Dim sL() As String
-        Dim tmp As String
-        While EOF(1) = False
-            tmp = LineInput(1)
-            ' Each line needs at least thirteen tab-separated fields, or the index throws. A
-            ' duplicate first field makes Add throw.
-            sL = Split(tmp, vbTab)
-            ConfVoiceID.Add(sL(0), sL(0))
-            ImgFukidasi.Add(sL(0), sL(1))
-            ImgName.Add(sL(0), sL(2))
-            ImgForwardFukidasi.Add(sL(0), sL(3))
-            ImgForwardName.Add(sL(0), sL(4))
-            LocationVoiceX.Add(sL(0), sL(5))
-            LocationVoiceY.Add(sL(0), sL(6))
-            VoiceWidth.Add(sL(0), sL(7))
-            VoiceHeight.Add(sL(0), sL(8))
-            LocationNameX.Add(sL(0), sL(9))
-            LocationNameY.Add(sL(0), sL(10))
-            NameWidth.Add(sL(0), sL(11))
-            NameHeight.Add(sL(0), sL(12))
+            Dim sL() As String
+            Dim tmp As String
+            While EOF(1) = False
+                tmp = LineInput(1)
+                ' Each line needs at least thirteen tab-separated fields, or the index throws. A
+                ' duplicate first field makes Add throw.
+                sL = Split(tmp, vbTab)
+                ConfVoiceID.Add(sL(0), sL(0))
+                ImgFukidasi.Add(sL(0), sL(1))
+                ImgName.Add(sL(0), sL(2))
+                ImgForwardFukidasi.Add(sL(0), sL(3))
+                ImgForwardName.Add(sL(0), sL(4))
+                LocationVoiceX.Add(sL(0), sL(5))
+                LocationVoiceY.Add(sL(0), sL(6))
+                VoiceWidth.Add(sL(0), sL(7))
+                VoiceHeight.Add(sL(0), sL(8))
+                LocationNameX.Add(sL(0), sL(9))
+                LocationNameY.Add(sL(0), sL(10))
+                NameWidth.Add(sL(0), sL(11))
+                NameHeight.Add(sL(0), sL(12))
 
-        End While
+            End While
 
-        FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
     End Sub
 
     Public Sub addRecord(ByRef pID As String, ByRef pImgFukidasi As String, ByRef pImgName As String, _
