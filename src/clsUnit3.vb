@@ -316,7 +316,7 @@ Public Class clsUnit3
         Dim i As Integer
         For i = 0 To LastIndex
             ' Sally is compared as a number, so only a value equal to 1 counts as deployed.
-            If Sally(i) = 1 Then C = C + 1
+            If Trim(Sally(i)) <> "" AndAlso Sally(i) = 1 Then C = C + 1
         Next
         CountSallyUnit = C
     End Function
