@@ -294,10 +294,14 @@ Public Class frmDrama
         DrawForm2()
     End Sub
     Private Sub btnKaihatu1_Click(sender As System.Object, e As System.EventArgs) Handles btnKaihatu1.Click
-        ' Relies on each DrawForm2 call advancing inx. Every remaining line's effects are applied,
-        ' including the final EN.
+        ' DrawForm2 does not advance inx on a blank line, so blank lines are stepped over here.
+        ' Every remaining line's effects are applied, including the final EN.
         Do Until oScriptFile.inx > oScriptFile.LastIndex
-            DrawForm2()
+            If Trim(oScriptFile.Line(oScriptFile.inx)) = "" Then
+                oScriptFile.inx += 1
+            Else
+                DrawForm2()
+            End If
         Loop
     End Sub
 
