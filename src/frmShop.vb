@@ -151,8 +151,8 @@ Public Class frmShop
         lblName.Text = parameterItemList.Name(index)
         lblNote.Text = parameterItemList.Note(index)
         lblItemID.Text = sItemID
-        ' btnBuy_Click and btnSell_Click read the price back from this label with CDbl, so this
-        ' text drives the money arithmetic.
+        ' Display only. btnBuy_Click and btnSell_Click take the price from parameterItemList for the
+        ' money arithmetic.
         lblPrice.Text = clsMasterConvertTerms.Data("frmShop_SymbolCurrency") & parameterItemList.Price(index)
 
         If TypeOf parameterItemList Is clsItemE Then
@@ -204,7 +204,7 @@ Public Class frmShop
             Exit Sub
         End If
         ' The test is strict, so an exact match is allowed: money 120, price 120 leaves 0.
-        If CDbl(lblPrice.Text) > clsMoneyPlayres.Money Then
+        If CDbl(parameterItemList.Price(parameterItemList.getIndexFromID(lblItemID.Text))) > clsMoneyPlayres.Money Then
             MsgFrm(clsMasterConvertTerms.Data("frmShop_Msg_NotEnoughMoney"), Me)
             Exit Sub
         End If
@@ -213,7 +213,7 @@ Public Class frmShop
         PlaySE(SE_BTN_BUY)
 
         ' Example: money 500, price 120 leaves 380. Selling adds the same full price back.
-        clsMoneyPlayres.Money = clsMoneyPlayres.Money - CDbl(lblPrice.Text)
+        clsMoneyPlayres.Money = clsMoneyPlayres.Money - CDbl(parameterItemList.Price(parameterItemList.getIndexFromID(lblItemID.Text)))
         lblMoney.Text = clsMoneyPlayres.Money
 
 
@@ -249,7 +249,7 @@ Public Class frmShop
         '音
         PlaySE(SE_BTN_SELL)
 
-        clsMoneyPlayres.Money = clsMoneyPlayres.Money + CDbl(lblPrice.Text)
+        clsMoneyPlayres.Money = clsMoneyPlayres.Money + CDbl(parameterItemList.Price(parameterItemList.getIndexFromID(lblItemID.Text)))
         lblMoney.Text = clsMoneyPlayres.Money
 
 
