@@ -1,6 +1,7 @@
 Public Class frmVideo2
     Private parameterNextForm As String
     Private iVolume = 50
+    Private bChangedByStatus As Boolean = False
     ''' <summary>
     ''' Setting the URL starts playback because autoStart is turned on in Load. Each new video gets
     ''' the stored anime volume.
@@ -43,6 +44,7 @@ Public Class frmVideo2
     Private Sub wmpVideo_StatusChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wmpVideo.StatusChange
         If wmpVideo.playState = WMPLib.WMPPlayState.wmppsStopped Then
             Me.CloseForm()
+            bChangedByStatus = True
             modCom.ChangeFrm(parameterNextForm, Me, "")
         End If
     End Sub
@@ -64,7 +66,11 @@ Public Class frmVideo2
     End Sub
 
     Private Sub lblSkipMovie_Click(sender As System.Object, e As System.EventArgs) Handles lblSkipMovie.Click
+        bChangedByStatus = False
         Me.CloseForm()
+        If bChangedByStatus Then
+            Exit Sub
+        End If
         modCom.ChangeFrm(parameterNextForm, Me, "")
     End Sub
     Private Sub frmVideo2_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
