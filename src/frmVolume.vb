@@ -42,8 +42,8 @@ Public Class frmVolume
     End Sub
 
     ''' <summary>
-    ''' A new volume is applied only when the mouse is released. Moving the slider by keyboard
-    ''' changes Value without calling setVolume.
+    ''' A new volume is applied when the mouse is released and whenever the user scrolls the
+    ''' slider by keyboard, mouse wheel or drag.
     ''' </summary>
     Private Sub tb_BGM_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tb_BGM.MouseUp
         Lib_frmBGM.setVolume(tb_BGM.Value * 10)
@@ -59,6 +59,22 @@ Public Class frmVolume
 
     Private Sub tb_Anime_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
      Handles tb_Anime.MouseUp
+        frmVideo2.setVolume(tb_Anime.Value)
+    End Sub
+
+    Private Sub tb_BGM_Scroll(sender As Object, e As System.EventArgs) Handles tb_BGM.Scroll
+        Lib_frmBGM.setVolume(tb_BGM.Value * 10)
+    End Sub
+
+    Private Sub tb_SE_Scroll(sender As Object, e As System.EventArgs) Handles tb_SE.Scroll
+        modSoundSE.setVolume(tb_SE.Value * 10)
+    End Sub
+
+    Private Sub tb_Voice_Scroll(sender As Object, e As System.EventArgs) Handles tb_Voice.Scroll
+        modSoundVoice.setVolume(tb_Voice.Value * 10)
+    End Sub
+
+    Private Sub tb_Anime_Scroll(sender As Object, e As System.EventArgs) Handles tb_Anime.Scroll
         frmVideo2.setVolume(tb_Anime.Value)
     End Sub
 End Class
