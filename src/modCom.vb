@@ -523,31 +523,34 @@ Module modCom
         ' This uses fixed file number 1 instead of FreeFile, so no other file may hold number 1
         ' while this runs.
         FileOpen(1, sPath, OpenMode.Input)
+        Try
 
-        oScriptFile.inx = 0
-        Do While (Not EOF(1))
+            oScriptFile.inx = 0
+            Do While (Not EOF(1))
 
-            inLine = LineInput(1)
-            ' Blank lines and lines starting with ' are dropped, so Line indexes do not match file
-            ' line numbers, and a rewrite loses those lines.
-            If (Trim(inLine) = "") Then 'データの改行と拡張用の改行を削除する
-                GoTo NextLp
-            End If
-            If Left(Trim(inLine), 1) = "'" Then
-                GoTo NextLp
-            End If
-            oScriptFile.Line(oScriptFile.inx) = inLine
-            oScriptFile.inx += 1
+                inLine = LineInput(1)
+                ' Blank lines and lines starting with ' are dropped, so Line indexes do not match file
+                ' line numbers, and a rewrite loses those lines.
+                If (Trim(inLine) = "") Then 'データの改行と拡張用の改行を削除する
+                    GoTo NextLp
+                End If
+                If Left(Trim(inLine), 1) = "'" Then
+                    GoTo NextLp
+                End If
+                oScriptFile.Line(oScriptFile.inx) = inLine
+                oScriptFile.inx += 1
 NextLp:
-        Loop
+            Loop
 
-        ' An empty file gives LastIndex = -1, so the writers' loops from 0 to LastIndex write
-        ' nothing.
-        oScriptFile.LastIndex = oScriptFile.inx - 1
-        ' The cursor is reset so callers read from Line(0).
-        oScriptFile.inx = 0
+            ' An empty file gives LastIndex = -1, so the writers' loops from 0 to LastIndex write
+            ' nothing.
+            oScriptFile.LastIndex = oScriptFile.inx - 1
+            ' The cursor is reset so callers read from Line(0).
+            oScriptFile.inx = 0
 
-        FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
         ' The ByRef argument is filled too, so the caller's variable and the return value hold the
         ' same array.
         Return oScriptFile
