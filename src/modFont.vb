@@ -100,6 +100,7 @@ Module modFont
 
             End Select
 
+            f.Dispose()
             f = New Font(FontFamily, iFontSize, Drawing.FontStyle.Regular)
 
         End If
