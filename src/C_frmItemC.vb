@@ -201,10 +201,7 @@ Public Class C_frmItemC
             lblHealthID.Text = .Health(idx)
             lblUnitID.Text = .UnitID(idx)
             lblHealthData.Text = clsMasterStatusAbnormality.Data(.Health(idx))
-            lblUnitName.Text = ""
-            If 0 <= clsUnitMaster.getIndexFromID(.UnitID(idx)) Then
-                lblUnitName.Text = clsUnitMaster.Name(clsUnitMaster.getIndexFromID(.UnitID(idx)))
-            End If
+            lblUnitName.Text = clsUnitMaster.getNameFromID(.UnitID(idx))
 
             '兵種名称を表示
             lblJobData.Text = clsMasterJob.Data(.Job(idx))

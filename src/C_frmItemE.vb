@@ -189,10 +189,7 @@ Public Class C_frmItemE
          lblHealthID.Text = .Health(index)
          lblHealthData.Text = clsMasterStatusAbnormality.Data(.Health(index))
          lblUnitID.Text = .UnitID(index)
-         lblUnitName.Text = ""
-         If 0 <= clsUnitMaster.getIndexFromID(.UnitID(index)) Then
-            lblUnitName.Text = clsUnitMaster.Name(clsUnitMaster.getIndexFromID(.UnitID(index)))
-         End If
+         lblUnitName.Text = clsUnitMaster.getNameFromID(.UnitID(index))
          lblJobData.Text = clsMasterJob.Data(.Job(index))
 
          txtHP.Text = .HP(index)

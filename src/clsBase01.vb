@@ -138,6 +138,21 @@ Public Class clsBase01
     End Function
 
     ''' <summary>
+    ''' The code is trimmed before lookup, and an unknown code gives an empty string rather than an
+    ''' error.
+    ''' </summary>
+    Public Function getNameFromID(ByVal pId As Object) As String
+        With Me
+            Dim i As Integer = .getIndexFromID(Trim(pId))
+            If i < 0 Then
+                getNameFromID = "" : Exit Function
+            Else
+                getNameFromID = .Name(i)
+            End If
+        End With
+    End Function
+
+    ''' <summary>
     ''' Returns 1 when the stock was changed, and -1 when ItemId is blank or not found.
     ''' </summary>
     Protected Function _AddAmount(ByRef ItemId As String, pAmount As Integer) As Integer

@@ -389,19 +389,5 @@ Public Class clsItemE
             AddRecord(clsItemEquipmentMaster, ItemId, pAmount)
         End If
     End Sub
-    ''' <summary>
-    ''' The code is trimmed before lookup, and an unknown code gives an empty string rather than an
-    ''' error.
-    ''' </summary>
-    Public Function getNameFromID(ByVal pId As Object) As String
-        With Me
-            Dim i As Integer = .getIndexFromID(Trim(pId))
-            If i < 0 Then
-                getNameFromID = "" : Exit Function
-            Else
-                getNameFromID = .Name(i)
-            End If
-        End With
-    End Function
 
 End Class
