@@ -220,8 +220,7 @@ Public Class C_frmMagic
             ' the list is sorted, so a row's position in the list is not its position in the
             ' master.
             Index = .getIndexFromID(Me.lv_List.FocusedItem.Text)
-            ' Only the ID labels are filled from the record. The name labels beside them keep
-            ' whatever the last pick or clear left.
+            ' The name labels beside the ID labels are looked up from their masters.
             Me.txtID.Text = .ID(Index)
             Me.txtName.Text = .Name(Index)
             Me.txtNote.Text = Replace(.Note(Index), "<BR>", vbCrLf)
@@ -229,10 +228,13 @@ Public Class C_frmMagic
             Me.txtMagicPoworCorrectionValue.Text = .MagicPoworCorrectionValue(Index)			'【攻撃物理魔法】魔法攻撃力補正値
             Me.txtMPConsumption.Text = .MPConsumption(Index)										'【攻撃物理魔法】MP消費
             Me.lblJobID.Text = .Job(Index)
+            Me.lblJobData.Text = modComCopyOfFile.clsMasterJob.Data(.Job(Index))
             Me.txtLV.Text = .LV(Index)
             Me.lblSexID.Text = .Sex(Index)
+            Me.lblSexData.Text = modComCopyOfFile.clsMasterSex.Data(.Sex(Index))
             Me.lblAbleToUse.Text = .AbleToUse(Index)
             Me.lblUnitID.Text = .UnitID(Index)
+            Me.lblUnitName.Text = modComCopyOfFile.clsUnitMaster.getNameFromID(.UnitID(Index))
             Me.txtPrice.Text = .Price(Index)
             Me.lblSoundEfect.Text = .SoundEfect(Index)
             Me.txtMinRange.Text = .MinRange(Index)													'【攻撃物理魔法】最短射程距離
@@ -242,6 +244,7 @@ Public Class C_frmMagic
             ' master holds.
             Me.lblIFF.Text = .IFF(Index)																'【攻撃物理魔法】照射をもたなければtrue
             Me.lblHealthID.Text = .Health(Index)													'【攻撃物理魔法】状態異常ID
+            Me.lblHealthData.Text = modComCopyOfFile.clsMasterStatusAbnormality.Data(.Health(Index))
             Me.txtHP.Text = .HP(Index)																'【強化】回復するHP
             Me.txtPowor.Text = .Powor(Index)															'【強化】増加攻撃力
             Me.txtMagicPowor.Text = .MagicPowor(Index)												'【強化】増加魔法攻撃力
@@ -253,9 +256,13 @@ Public Class C_frmMagic
             Me.txtCharm.Text = .Charm(Index)															'【強化】増加する魅力
             Me.txtMovingRange.Text = .MovingRange(Index)												'【強化】増カロする移動可能範囲
             Me.lblAttributionMatterAttackID.Text = .AttributionMatterAttack(Index)					'【強化】付加する物理属性（攻撃時）
+            Me.lblAttributionMatterAttackData.Text = modComCopyOfFile.clsMasterAttributionMatter.Data(.AttributionMatterAttack(Index))
             Me.lblAttributionMatterGuardID.Text = .AttributionMatterGuard(Index)					'【強化】付加する物理属性（防御時）
+            Me.lblAttributionMatterGuardData.Text = modComCopyOfFile.clsMasterAttributionMatter.Data(.AttributionMatterGuard(Index))
             Me.lblAttributionMagicAttackID.Text = .AttributionMagicAttack(Index)					'【強化】付加する魔法属性（攻撃時）
+            Me.lblAttributionMagicAttackData.Text = modComCopyOfFile.clsMasterAttributionMagic.Data(.AttributionMagicAttack(Index))
             Me.lblAttributionMagicGuardID.Text = .AttributionMagicGuard(Index)					'【強化】付加する魔法属性（防御時）
+            Me.lblAttributionMagicGuardData.Text = modComCopyOfFile.clsMasterAttributionMagic.Data(.AttributionMagicGuard(Index))
         End With
     End Sub
 
