@@ -251,7 +251,7 @@ Public Class clsItemC
             ReDim Preserve AriaOfWeapon(LastIndex)
             ReDim Preserve SoundEfect(LastIndex)
 
-            ID_Index.Add(pID, LastIndex)
+            ID_Index.Add(Trim(pID), LastIndex)
             idx = LastIndex
         Else
             idx = getIndexFromID(pID)

@@ -334,7 +334,7 @@ Public Class clsItemE
             ReDim Preserve AttributionMagicAttack(LastIndex)
             ReDim Preserve AttributionMagicGuard(LastIndex)
 
-            ID_Index.Add(pID, LastIndex)
+            ID_Index.Add(Trim(pID), LastIndex)
             TmpIndex = LastIndex
         Else
             TmpIndex = getIndexFromID(pID)

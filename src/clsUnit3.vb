@@ -524,7 +524,7 @@ Public Class clsUnit3
             ReDim Preserve Sum_MaxRound(LastIndex) ' ステータス（生データの集計）・MaxRound
 
             ' The ID is registered only for a new row; an existing row keeps its index.
-            ID_Index.Add(pID, LastIndex)
+            ID_Index.Add(Trim(pID), LastIndex)
             I = LastIndex
         Else
             I = getIndexFromID(pID)
