@@ -175,8 +175,8 @@ Public Class C_frmItemC
 
         Dim idx As Integer
 
-        ' With no rows there is nothing focused to look up.
-        If lv_List.Items.Count <= 0 Then
+        ' With no rows or no focused row there is nothing to look up.
+        If lv_List.Items.Count <= 0 OrElse lv_List.FocusedItem Is Nothing Then
             Exit Sub
         End If
 

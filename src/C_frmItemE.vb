@@ -166,8 +166,8 @@ Public Class C_frmItemE
    ''' </summary>
    Private Sub lv_List_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lv_List.SelectedIndexChanged
       Dim index As Integer
-      ' This guard covers only an empty list.
-      If lv_List.Items.Count <= 0 Then Exit Sub
+      ' This guard covers an empty list and a list with no focused row.
+      If lv_List.Items.Count <= 0 OrElse lv_List.FocusedItem Is Nothing Then Exit Sub
 
       With clsItemEquipmentMaster
          ' The record is found by ID text, not by list position, because the list is sorted and

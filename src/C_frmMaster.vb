@@ -65,8 +65,8 @@ Public Class C_frmMaster
     ''' <remarks></remarks>
     Private Sub subLVChanged(ByRef lv As ListView, ByRef txtID As Control, ByRef txtData As Control)
 
-        ' An empty list has no row to copy into the boxes.
-        If lv.Items.Count <= 0 Then
+        ' An empty list, or one with no focused row, has no row to copy into the boxes.
+        If lv.Items.Count <= 0 OrElse lv.FocusedItem Is Nothing Then
             Exit Sub
         End If
         ' Copying the clicked row into the boxes is what lets the add button update that entry

@@ -277,12 +277,11 @@ Public Class C_frmNoteNarration
 
     Private Sub lv_List_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lv_List.SelectedIndexChanged
 
-        If lv_List.Items.Count <= 0 Then
+        If lv_List.Items.Count <= 0 OrElse lv_List.FocusedItem Is Nothing Then
             Exit Sub
         End If
 
-        ' FocusedItem is read rather than the selection. The guard above only covers an empty
-        ' list.
+        ' FocusedItem is read rather than the selection.
         Dim id As String = lv_List.FocusedItem.Text
 
         With clsC

@@ -136,6 +136,7 @@ Public Class C_frmSelect
 
         Dim iNo As Integer
 
+        If lv_List.FocusedItem Is Nothing Then Exit Sub
         iNo = lv_List.FocusedItem.Text
         ' The index accesses expect all 13 fields that MakeLine writes.
         Dim sw As String() = Split(oScriptFile.Line(iNo), vbTab)

@@ -268,7 +268,7 @@ Public Class C_frmUnit
     Private Sub lv_List_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lv_List.SelectedIndexChanged
 
         ' 一覧が空なら実行しない
-        If lv_List.Items.Count <= 0 Then
+        If lv_List.Items.Count <= 0 OrElse lv_List.FocusedItem Is Nothing Then
             Exit Sub
         End If
 

@@ -384,7 +384,7 @@ Public Class frmEquipment
     Private Sub lv_ItemList_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles lv_ItemList.SelectedIndexChanged
         Dim sItemID As String
 
-        If Me.lv_ItemList.Items.Count <= 0 Then
+        If Me.lv_ItemList.Items.Count <= 0 OrElse Me.lv_ItemList.FocusedItem Is Nothing Then
             'no record
         Else
             Call PlaySE(SE_ITEM_LIST)

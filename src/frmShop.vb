@@ -398,8 +398,8 @@ Public Class frmShop
     End Sub
 
     Private Sub lv_ItemList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lv_ItemList.SelectedIndexChanged
-        ' FocusedItem is read below, so an empty list exits first.
-        If lv_ItemList.Items.Count <= 0 Then
+        ' FocusedItem is read below, so an empty list or one with no focused row exits first.
+        If lv_ItemList.Items.Count <= 0 OrElse lv_ItemList.FocusedItem Is Nothing Then
             Exit Sub
         End If
 
