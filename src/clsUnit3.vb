@@ -108,79 +108,82 @@ Public Class clsUnit3
         Dim Input1Line As String
 
         FileOpen(Pc, FilePath, OpenMode.Input)
-        ' Loading writes straight into the 10000 slots (0 to 9999) made above, so the file can
-        ' hold at most 10000 lines.
-        Do Until EOF(Pc)
-            Input1Line = LineInput(Pc)
-            ' Each line needs at least 48 tab-separated fields, a(0) to a(47). With fewer, the
-            ' reads below go out of range, and a blank line fails at a(1). Fields past a(47) are
-            ' dropped and are not written back on save.
-            a = Split(Input1Line, vbTab)
-            ID2 = a(0)
-            ' Hashtable.Add throws if the same ID appears on two lines, so IDs in the file must be
-            ' unique.
-            ID_Index.Add(ID2, Inx)
-            ' Keeps the raw line as read.
-            Lines(Inx) = Input1Line
-            ID(Inx) = a(0)
-            Name(Inx) = a(1)
-            Position(Inx) = a(2)
-            Note(Inx) = a(3)
-            Img(Inx) = a(4)
-            Sex(Inx) = a(5)
-            Price(Inx) = a(6)
-            Amount(Inx) = a(7)
-            Job(Inx) = a(8)
-            Health(Inx) = a(9)
+        Try
+            ' Loading writes straight into the 10000 slots (0 to 9999) made above, so the file can
+            ' hold at most 10000 lines.
+            Do Until EOF(Pc)
+                Input1Line = LineInput(Pc)
+                ' Each line needs at least 48 tab-separated fields, a(0) to a(47). With fewer, the
+                ' reads below go out of range, and a blank line fails at a(1). Fields past a(47) are
+                ' dropped and are not written back on save.
+                a = Split(Input1Line, vbTab)
+                ID2 = a(0)
+                ' Hashtable.Add throws if the same ID appears on two lines, so IDs in the file must be
+                ' unique.
+                ID_Index.Add(ID2, Inx)
+                ' Keeps the raw line as read.
+                Lines(Inx) = Input1Line
+                ID(Inx) = a(0)
+                Name(Inx) = a(1)
+                Position(Inx) = a(2)
+                Note(Inx) = a(3)
+                Img(Inx) = a(4)
+                Sex(Inx) = a(5)
+                Price(Inx) = a(6)
+                Amount(Inx) = a(7)
+                Job(Inx) = a(8)
+                Health(Inx) = a(9)
 
-            UnitID(Inx) = a(10)
-            LV(Inx) = a(11)
-            Experience(Inx) = a(12)
-            HP(Inx) = a(13)
-            MaxHP(Inx) = a(14)
-            MP(Inx) = a(15)
-            MaxMP(Inx) = a(16)
-            Powor(Inx) = a(17)
-            MagicPowor(Inx) = a(18)
-            Guard(Inx) = a(19)
-            MagicGuard(Inx) = a(20)
-            Instantaneous(Inx) = a(21)
-            Tecnic(Inx) = a(22)
-            Reflexes(Inx) = a(23)
-            Charm(Inx) = a(24)
-            MovingRange(Inx) = a(25)
-            Round(Inx) = a(26)
-            MaxRound(Inx) = a(27)
-            TwoHanded(Inx) = a(28)
-            UnitType(Inx) = a(29)
-            ImgPiece(Inx) = a(30)
-            Anime(Inx) = a(31)
-            EquipmentRight(Inx) = a(32)
-            EquipmentLeft(Inx) = a(33)
-            EquipmentHead(Inx) = a(34)
-            EquipmentBody(Inx) = a(35)
-            EquipmentFoot(Inx) = a(36)
-            EquipmentAccessories(Inx) = a(37)
+                UnitID(Inx) = a(10)
+                LV(Inx) = a(11)
+                Experience(Inx) = a(12)
+                HP(Inx) = a(13)
+                MaxHP(Inx) = a(14)
+                MP(Inx) = a(15)
+                MaxMP(Inx) = a(16)
+                Powor(Inx) = a(17)
+                MagicPowor(Inx) = a(18)
+                Guard(Inx) = a(19)
+                MagicGuard(Inx) = a(20)
+                Instantaneous(Inx) = a(21)
+                Tecnic(Inx) = a(22)
+                Reflexes(Inx) = a(23)
+                Charm(Inx) = a(24)
+                MovingRange(Inx) = a(25)
+                Round(Inx) = a(26)
+                MaxRound(Inx) = a(27)
+                TwoHanded(Inx) = a(28)
+                UnitType(Inx) = a(29)
+                ImgPiece(Inx) = a(30)
+                Anime(Inx) = a(31)
+                EquipmentRight(Inx) = a(32)
+                EquipmentLeft(Inx) = a(33)
+                EquipmentHead(Inx) = a(34)
+                EquipmentBody(Inx) = a(35)
+                EquipmentFoot(Inx) = a(36)
+                EquipmentAccessories(Inx) = a(37)
 
-            LVUPHP(Inx) = a(38)
-            LVUMP(Inx) = a(39)
-            LVUPPowor(Inx) = a(40)
-            LVUPGuard(Inx) = a(41)
-            LVUPMagicGuard(Inx) = a(42)
-            LVUPInstantaneous(Inx) = a(43)
-            LVUPTecnic(Inx) = a(44)
-            LVUPReflexes(Inx) = a(45)
-            LVUPCharm(Inx) = a(46)
-            Sally(Inx) = a(47) '出撃個体のリスト 
-            ' Sums are worked out as each row loads, so clsItemEquippedPlayres must already hold
-            ' the equipped items when this class is built. Otherwise every lookup misses and the
-            ' sums hold base stats only.
-            Call SumStatus1(Inx)
+                LVUPHP(Inx) = a(38)
+                LVUMP(Inx) = a(39)
+                LVUPPowor(Inx) = a(40)
+                LVUPGuard(Inx) = a(41)
+                LVUPMagicGuard(Inx) = a(42)
+                LVUPInstantaneous(Inx) = a(43)
+                LVUPTecnic(Inx) = a(44)
+                LVUPReflexes(Inx) = a(45)
+                LVUPCharm(Inx) = a(46)
+                Sally(Inx) = a(47) '出撃個体のリスト 
+                ' Sums are worked out as each row loads, so clsItemEquippedPlayres must already hold
+                ' the equipped items when this class is built. Otherwise every lookup misses and the
+                ' sums hold base stats only.
+                Call SumStatus1(Inx)
 
-            LastIndex = Inx
-            Inx = Inx + 1
-        Loop
-        FileClose(Pc)
+                LastIndex = Inx
+                Inx = Inx + 1
+            Loop
+        Finally
+            FileClose(Pc)
+        End Try
         ' Trims every array so its upper bound equals LastIndex. The loops To LastIndex and the
         ' grow-by-one in AddRecord rely on this. For an empty file, LastIndex stays -1 and the
         ' arrays keep their 10000 slots.
