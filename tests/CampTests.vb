@@ -115,8 +115,11 @@ Public Class CampTests
 
     <Fact>
     Public Sub TheShopBuysAndSellsAndRefusesWithoutMoney()
+        ' A currency symbol stands before the price shown; trades still take the price itself.
+        Ui(Sub() clsMasterConvertTerms.Data("frmShop_SymbolCurrency") = "G")
         Ui(Sub() Forms.frmCampe.btnShopCBuy.PerformClick())
         Ui(Sub() Pick(Forms.frmShop.lv_ItemList, "C001"))
+        Assert.Equal("G50", Ui(Function() Forms.frmShop.lblPrice.Text))
         Ui(Sub() Forms.frmShop.btnBuy.PerformClick())
         Assert.Equal(550L, Ui(Function() clsMoneyPlayres.Money))
         Assert.Equal("6", Ui(Function() CStr(clsItemCPlayres.Amount(clsItemCPlayres.getIndexFromID("C001")))))
@@ -154,9 +157,15 @@ Public Class CampTests
     <Fact>
     Public Sub SavingToASlotWritesTheSlotAndLoadingItBringsItBack()
         Ui(Sub() clsMoneyPlayres.Money = 1234)
+        ' The slot's play time goes on from what it holds: 30 seconds and 30 more make a minute.
+        File.WriteAllText(Path.Combine(GameData, "FileSaved03/SystemStatus.txt"), "00:00:30" & vbTab & vbTab & vbTab & vbTab & "CA" & vbTab & vbCrLf)
         OpenSaveLoad(True)
-        Ui(Sub() Pick(Forms.frmSaveLoad.lv_SavedSystemStatusList, "3"))
+        Ui(Sub()
+               Pick(Forms.frmSaveLoad.lv_SavedSystemStatusList, "3")
+               modCom.datetimeStart = Now.AddSeconds(-30)
+           End Sub)
         Assert.Equal("セーブしました。", ClickForMessage(Sub() Forms.frmSaveLoad.btnSave.PerformClick()))
+        Assert.StartsWith("00:01:", ReadLines("FileSaved03/SystemStatus.txt")(0))
         Assert.Equal("1234", ReadLines("FileSaved03/Money.txt")(0))
         Assert.Equal(3, ReadLines("FileSaved03/UnitPlayres.txt").Length)
         Assert.Equal("CA", ReadLines("FileSaved03/SystemStatus.txt")(0).Split(ControlChars.Tab)(4))

@@ -39,13 +39,16 @@ Public Class CreatorDataTests
     Public Sub TheSaveLoadEditorUpdatesARowAndPreviews()
         Ui(Sub()
                Forms.C_frmMenu.btnSaveLoad.PerformClick()
+               ' Update before any row is picked does nothing.
+               Forms.C_frmSaveLoad.btnUpd.PerformClick()
                Pick(Forms.C_frmSaveLoad.lv_List, "2")
                Forms.C_frmSaveLoad.txtTxt.Text = "保存する"
+               Forms.C_frmSaveLoad.btnBGMStop.PerformClick()
                Forms.C_frmSaveLoad.btnUpd.PerformClick()
                Forms.C_frmSaveLoad.btnPrev.PerformClick()
            End Sub)
         Dim row = ReadLines("ScriptSaveLoad/SaveLoadScript.txt")(2).Split(ControlChars.Tab)
-        Assert.Equal({"ButtonSave", "保存する"}, {row(0), row(9)})
+        Assert.Equal({"ButtonSave", "stop", "保存する"}, {row(0), row(4), row(9)})
         Assert.Equal(11, row.Length)
         Assert.True(Ui(Function() Forms.frmSaveLoad.Visible AndAlso Forms.frmSaveLoad.btnSave.Text = "保存する"))
     End Sub
@@ -221,6 +224,14 @@ Public Class CreatorDataTests
                Pick(Forms.C_frmMagic.lv_List, "X1")
            End Sub)
         Assert.Equal("一行目" & vbCrLf & "二行目", Ui(Function() Forms.C_frmMagic.txtNote.Text))
+        ' An ID typed with a space is saved twice as one record.
+        Ui(Sub()
+               Forms.C_frmMagic.txtID.Text = "X9 "
+               Forms.C_frmMagic.btnAdd.PerformClick()
+               Forms.C_frmMagic.txtID.Text = "X9 "
+               Forms.C_frmMagic.btnAdd.PerformClick()
+           End Sub)
+        Assert.Single(ReadLines("MasterFile/MagicAttackMaster.txt"), Function(l) l.StartsWith("X9"))
     End Sub
 
     <Fact>

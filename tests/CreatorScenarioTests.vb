@@ -197,6 +197,8 @@ Public Class CreatorScenarioTests
                Forms.C_frmCampe.btnClearUnitCompulsorySally.PerformClick()
                Forms.C_frmCampe.btnUpd.PerformClick()
            End Sub)
+        ' The updated row's own fields stay open for the next edit.
+        Assert.True(Ui(Function() Forms.C_frmCampe.PanelSally.Enabled))
         Dim row = Fields("ScriptCampe/Scenario01_0001_01_CampeScript.txt")(10)
         Assert.Equal({"Campe_CH", "", "1", ""}, {row(0), row(4), row(5), row(6)})
     End Sub
