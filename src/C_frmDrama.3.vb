@@ -58,7 +58,7 @@ Partial Public Class C_frmDrama
         End If
 
         '↓Line読込
-        oScriptFile = ReadScriptFile(sPathFile, oScriptFile, 10009)
+        oScriptFile = ReadScriptFile(sPathFile, oScriptFile, MAX_LINE_ON_DRAMA_SCRIPT_FILE)
 
         '↓保存した値を取得
         If 0 <= oScriptFile.LastIndex Then
@@ -343,7 +343,7 @@ Partial Public Class C_frmDrama
         ' written along with the deletion.
         Call WriteScriptFile(sPathFile, oScriptFile)
         ' ↑ファイル上には行が残るので、以下の処理で行を削除
-        oScriptFile = ReadScriptFile(sPathFile, oScriptFile, 10009)
+        oScriptFile = ReadScriptFile(sPathFile, oScriptFile, MAX_LINE_ON_DRAMA_SCRIPT_FILE)
         Call DrowList()
         ' Indices after the removed line shift down by one, so the old targets are cleared rather
         ' than reused.
@@ -371,7 +371,7 @@ Partial Public Class C_frmDrama
             Exit Sub
         End If
         Call WriteScriptFile2(sPathFile, oScriptFile, txtInsLine.Text, MakeLine())
-        oScriptFile = ReadScriptFile(sPathFile, oScriptFile, 10009)
+        oScriptFile = ReadScriptFile(sPathFile, oScriptFile, MAX_LINE_ON_DRAMA_SCRIPT_FILE)
         Call DrowList()
         lblUpdLine.Text = ""
         lblDelLine.Text = ""

@@ -64,8 +64,8 @@ Public Class MDIParent1
 
         ' The size is set after the children are attached. SizeChanged holds the window to 1024 x
         ' 900 at most.
-        Me.Width = 1024
-        Me.Height = 900
+        Me.Width = WINDOW_WIDTH
+        Me.Height = WINDOW_HEIGHT
         Me.Text = "SimuTak"
         MaximizeBox = False
 
@@ -103,10 +103,10 @@ Public Class MDIParent1
         Dim newFSize As Size
         ' Either dimension over the limit resets both. Setting Size raises SizeChanged again, and
         ' the second call passes the check.
-        If Me.Height > 900 Or Me.Width > 1024 Then
+        If Me.Height > WINDOW_HEIGHT Or Me.Width > WINDOW_WIDTH Then
             With newFSize
-                .Width = 1024
-                .Height = 900
+                .Width = WINDOW_WIDTH
+                .Height = WINDOW_HEIGHT
             End With
             Me.Size = newFSize
         End If

@@ -83,7 +83,7 @@ Public Class frmCampe
         SaveAuto = True
 
         ' --- スクリプトファイルを読み込む ---
-        oScriptFile = ReadScriptFile(PATH_CAMPE_SCRIPT & sNextScriptFile, oScriptFile, 52)
+        oScriptFile = ReadScriptFile(PATH_CAMPE_SCRIPT & sNextScriptFile, oScriptFile, MAX_LINE_ON_CAMPE_SCRIPT_FILE)
 
         ' --- 描画 ---
         Call DrawForm()

@@ -16,7 +16,7 @@ Public Class frmDrama
         Me.WindowState = FormWindowState.Maximized
 
         If oSF Is Nothing Then
-            oScriptFile = ReadScriptFile(PATH_DRAMA_SCRIPT & sNextScriptFile, oScriptFile, 10009)
+            oScriptFile = ReadScriptFile(PATH_DRAMA_SCRIPT & sNextScriptFile, oScriptFile, MAX_LINE_ON_DRAMA_SCRIPT_FILE)
         Else
             oScriptFile = oSF
         End If

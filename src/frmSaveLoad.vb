@@ -67,7 +67,7 @@ Public Class frmSaveLoad
             ' Always adds exactly ten rows, so selecting Items(0) further down is always possible.
             AddItem(aryPATH_FILE_SAVED(inx), inx)
         Next
-        oScriptFile = ReadScriptFile(FILE_SAVE_LOAD_SCRIPT, oScriptFile, 15)
+        oScriptFile = ReadScriptFile(FILE_SAVE_LOAD_SCRIPT, oScriptFile, MAX_LINE_ON_SAVE_LOAD_FILE)
         ' The loop variable is oScriptFile.inx itself, because DrawForm reads the current line
         ' through it.
         For oScriptFile.inx = 0 To oScriptFile.LastIndex

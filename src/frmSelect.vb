@@ -16,7 +16,7 @@ Public Class frmSelect
     ''' </summary>
     Sub FormLoad2()
         Me.WindowState = FormWindowState.Maximized
-        oScriptFile = ReadScriptFile(PATH_SELECT_SCRIPT & sNextScriptFile, oScriptFile, 17)
+        oScriptFile = ReadScriptFile(PATH_SELECT_SCRIPT & sNextScriptFile, oScriptFile, MAX_LINE_ON_SELECT_SCRIPT_FILE)
         DrawForm()
         '------------------------------------------------
         '　ロードフォームを閉じる
