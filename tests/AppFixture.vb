@@ -82,9 +82,9 @@ Public Class AppFixture
     End Sub
 
     ''' <summary>For a click that opens a modal window: it goes on while the test waits.</summary>
-    Public Shared Sub UiAsync(a As Action)
-        invoker.BeginInvoke(a)
-    End Sub
+    Public Shared Function UiAsync(a As Action) As IAsyncResult
+        Return invoker.BeginInvoke(a)
+    End Function
 
     Public Shared Sub WaitUntil(cond As Func(Of Boolean), Optional seconds As Integer = 20)
         Dim limit As Date = Now.AddSeconds(seconds)

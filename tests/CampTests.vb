@@ -19,15 +19,18 @@ Public Class CampTests
         Return clsUnitPlayres.getIndexFromID(id)
     End Function
 
-    ''' <summary>Clicks a control whose click shows frmMsg, and returns the message after closing it.</summary>
+    ''' <summary>Clicks a control whose click shows frmMsg, and returns the message after closing it
+    ''' and after the click's handler has ended.</summary>
     Private Shared Function ClickForMessage(click As Action) As String
-        UiAsync(click)
+        Dim clicked As IAsyncResult = UiAsync(click)
         Dim msg As Form = WaitForModal("frmMsg")
-        Return Ui(Function()
-                      Dim text As String = CType(msg, frmMsg).lblMsg.Text
-                      ClickOn(CType(msg, frmMsg).lblMsg)
-                      Return text
-                  End Function)
+        Dim text As String = Ui(Function()
+                                    Dim shownText As String = CType(msg, frmMsg).lblMsg.Text
+                                    ClickOn(CType(msg, frmMsg).lblMsg)
+                                    Return shownText
+                                End Function)
+        clicked.AsyncWaitHandle.WaitOne(30000)
+        Return text
     End Function
 
     <Fact>
