@@ -516,8 +516,9 @@ Public Class frmCampe
 
                 ' A Sally value of "1" marks a unit chosen for the sortie.
                 If clsUnitPlayres.Sally(i) = "1" Then
-                    ' A unit counts as allowed when its ID occurs within the allowed-list text.
-                    If InStr(sUnitAbleToSally, clsUnitPlayres.ID(i)) = 0 Then
+                    ' A unit counts as allowed when its ID is one of the space-separated IDs of the
+                    ' allowed list, as the compulsory list below is split.
+                    If InStr(" " & sUnitAbleToSally & " ", " " & clsUnitPlayres.ID(i) & " ") = 0 Then
                         sMsg = clsUnitPlayres.Name(i) & clsMasterConvertTerms.Data("frmCampe_Msg_CantSally")
                         MsgFrm(sMsg, Me)
                         CloseFrm(Me)

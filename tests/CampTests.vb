@@ -220,6 +220,9 @@ Public Class CampTests
                clsUnitPlayres.Sally(Unit("U003")) = "1"
            End Sub)
         Assert.Equal("ゴードン出撃できないユニットがいます。", ClickForMessage(Sub() Forms.frmCampe.btnGoNext.PerformClick()))
+        ' Nor is one whose ID is only a part of an allowed ID.
+        Ui(Sub() Forms.frmCampe.GetType().GetField("sUnitAbleToSally", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Forms.frmCampe, "U001 U0030"))
+        Assert.Equal("ゴードン出撃できないユニットがいます。", ClickForMessage(Sub() Forms.frmCampe.btnGoNext.PerformClick()))
         ' The compulsory unit left behind.
         Ui(Sub()
                clsUnitPlayres.Sally(Unit("U003")) = "0"
