@@ -274,14 +274,22 @@ Public Class frmEquipment
 
             Dim indexItemE As Integer = clsItemEPlayres.getIndexFromID(prmItemID)
 
-            ' Each total is the unit's base value plus the candidate item's value. SubItemsAdd
-            ' then compares it with the unit's current Sum_ total, so base Powor 10 plus item 5
-            ' gives 15, and against Sum_Powor 12 that shows "up 3".
-            Dim 総合力 As Integer = .Powor(indexUnit) + toNum(clsItemEPlayres.Powor(indexItemE))
-            Dim 総合魔力 As Integer = .MagicPowor(indexUnit) + toNum(clsItemEPlayres.MagicPowor(indexItemE))
-            Dim 総合防御力 As Integer = .Guard(indexUnit) + toNum(clsItemEPlayres.Guard(indexItemE))
-            Dim 総合魔防 As Integer = .MagicGuard(indexUnit) + toNum(clsItemEPlayres.MagicGuard(indexItemE))
-            Dim 総合移動力 As Integer = .MovingRange(indexUnit) + toNum(clsItemEPlayres.MovingRange(indexItemE))
+            ' Each total is the unit's current Sum_ total with the candidate item in place of the
+            ' item now in this slot; the other slots' gear stays. SubItemsAdd then compares it with
+            ' Sum_, so Sum_Powor 17 with a worn sword of 5 and a candidate of 12 shows "up 7".
+            Dim 総合力 As Integer = .Sum_Powor(indexUnit) + toNum(clsItemEPlayres.Powor(indexItemE))
+            Dim 総合魔力 As Integer = .Sum_MagicPowor(indexUnit) + toNum(clsItemEPlayres.MagicPowor(indexItemE))
+            Dim 総合防御力 As Integer = .Sum_Guard(indexUnit) + toNum(clsItemEPlayres.Guard(indexItemE))
+            Dim 総合魔防 As Integer = .Sum_MagicGuard(indexUnit) + toNum(clsItemEPlayres.MagicGuard(indexItemE))
+            Dim 総合移動力 As Integer = .Sum_MovingRange(indexUnit) + toNum(clsItemEPlayres.MovingRange(indexItemE))
+            Dim indexWorn As Integer = clsItemEquippedPlayres.getIndexFromID(Me.lblEquippedItemID.Text)
+            If indexWorn >= 0 Then
+                総合力 -= toNum(clsItemEquippedPlayres.Powor(indexWorn))
+                総合魔力 -= toNum(clsItemEquippedPlayres.MagicPowor(indexWorn))
+                総合防御力 -= toNum(clsItemEquippedPlayres.Guard(indexWorn))
+                総合魔防 -= toNum(clsItemEquippedPlayres.MagicGuard(indexWorn))
+                総合移動力 -= toNum(clsItemEquippedPlayres.MovingRange(indexWorn))
+            End If
 
             Dim lvItem1 As New ListViewItem
             lvItem1.Text = .Name(indexUnit)

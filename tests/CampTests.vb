@@ -96,6 +96,15 @@ Public Class CampTests
         Ui(Sub() Forms.frmEquipment.btnChange.PerformClick())
         Assert.Equal("E002", Ui(Function() clsUnitPlayres.EquipmentBody(Unit("U001"))))
         Assert.Equal("11", Ui(Function() clsUnitPlayres.Sum_Guard(Unit("U001"))))
+        ' A candidate's preview keeps the other slots' gear and takes off only this slot's item:
+        ' the great sword against the worn bronze sword, with the armour still on the body.
+        Ui(Sub() Forms.frmEquipment.btnClose.PerformClick())
+        Ui(Sub() Forms.frmUnit.btnEquipmentRight.PerformClick())
+        Ui(Sub() Pick(Forms.frmEquipment.lv_ItemList, "E001"))
+        Ui(Sub() Forms.frmEquipment.btnChange.PerformClick())
+        Ui(Sub() Pick(Forms.frmEquipment.lv_ItemList, "E003"))
+        Assert.Equal("up 7", Ui(Function() Forms.frmEquipment.lv_Status.Items(0).SubItems(1).Text))
+        Assert.Equal("", Ui(Function() Forms.frmEquipment.lv_Status.Items(0).SubItems(3).Text))
     End Sub
 
     <Fact>
